@@ -1,0 +1,4 @@
+Partial Class Form8
+    Inherits System.Windows.Forms.Form
+
+End Class
