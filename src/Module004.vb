@@ -23,6 +23,8 @@ Module Module004
     ''' 1.15·γf cap. Temp3 always ends equal to the final cx or cy.
     ''' </summary>
     Private cx_Temp1, cx_Temp2, cx_Temp3, cy_Temp1, cy_Temp2, cy_Temp3 As Single
+    Private Const Num_FS As Integer = 12
+    Private Const s_kg_2_t As Single = 98.1
 
     ''' <summary>
     ''' Reads all inputs from Form4 and works out how much of the section is used in bending, in

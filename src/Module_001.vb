@@ -249,7 +249,7 @@ Module Module_001
             TXTCRLF()
             ' ImageList is zero-based, so scheme 1 uses image 0. This index must stay within the
             ' list, because it has no Case Else fallback like the chart below.
-            TXTImagePaste(Form1.ImageList1.Images.Item(Form1.NumericUpDown1.Value - 1), HorizontalAlignment.Center)
+            TXTImagePaste(Form1.ImageList1.Images.Item(CInt(Form1.NumericUpDown1.Value) - 1), HorizontalAlignment.Center)
             TXTCRLF()
             T_TEXT("Рис. 1 - Расчетная схема балки с указанием действующих нагрузок", FontStyle.Italic, HorizontalAlignment.Center, 9)
             TXTCRLF()
