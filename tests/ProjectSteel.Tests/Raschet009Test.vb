@@ -1,0 +1,82 @@
+Public Class Raschet009Test
+
+    ''' <summary>Открывает Form9 из дерева (Узел10) и применяет сварной двутавр через frmSechenie; возвращает тексты его сообщений.</summary>
+    Private Function SvarnoyDvutavr(ByVal H As Decimal, ByVal B1 As Decimal, ByVal B2 As Decimal, ByVal Tf As Decimal, ByVal Tw As Decimal) As List(Of String)
+        Dim G As MDIParent1 = Formy.MDIParent1
+        G.Show()
+        G.TreeView1.SelectedNode = G.TreeView1.Nodes.Find("Узел10", True)(0)
+        Sobytie(G.TreeView1, "DoubleClick")
+        Dim Soobsheniya As New List(Of String)
+        SDialogami(Sub() Sobytie(Formy.Form9.PictureBox2, "Click"), DialogResult.OK,
+                          Sub(S As Form)
+                              Dim F As frmSechenie = CType(S, frmSechenie)
+                              ' Под Xvfb без оконного менеджера окно не получает Activated; вызываем его,
+                              ' как при показе окна пользователю (блокировка кнопок и tf2 = tf1 для расчета 9).
+                              Sobytie(F, "Activated")
+                              Sobytie(F.Button2, "Click")
+                              F.NumericUpDown1.Value = H
+                              F.NumericUpDown2.Value = B1
+                              F.NumericUpDown3.Value = B2
+                              F.NumericUpDown4.Value = Tf
+                              F.NumericUpDown6.Value = Tw
+                              Sobytie(F.Button_dv1, "Click")
+                              ' Сообщение об ошибке открывается внутри этого обработчика; его закрывает вложенный вызов.
+                              Soobsheniya.AddRange(SDialogami(Sub() Sobytie(F.Button55, "Click")))
+                          End Sub)
+        Return Soobsheniya
+    End Function
+
+    ''' <summary>
+    ''' Несимметричный сварной двутавр h 60, b1 30 (сжатый), b2 20, tf 1.2, tw 0.8 см:
+    ''' c = (36·59.4 + 24·0.6 + 46.08·30) / 106.08 = 33.326 см, Ix = 63435.7 см⁴;
+    ''' Wx1 = Ix/(60 - 33.326) = 2378.18, Wx2 = Ix/33.326 = 1903.49 см³.
+    ''' M 40 т·м, Q 30 т, Ryw = Ryf = 240/98.1 = 2.44648 т/см², E = 206000/98.1, γc 1:
+    ''' σ1 = 4000/2378.18 = 1.68196, σ2 = 4000/1903.49 = 2.10140 (оба меньше Ryf);
+    ''' hw = hef = 57.6, Aw = 46.08, τ = 30/46.08 = 0.65104, τ/Rsw = 0.65104/(0.58·2.44648) = 0.45882;
+    ''' λw = 72·√(2.44648/2099.898) = 2.45756; α (табл. 18) = 0.239141 + 0.91763·(0.202141 - 0.239141) = 0.205189;
+    ''' √(Ryw² - 3τ²) = 2.17111; h1 = 28.8 + (24·2.10140 - 36·1.68196)/(1.6·2.17111) = 25.8877;
+    ''' знаменатель = 1.68196·36·25.8877 + 2.10140·24·31.7123 + 4·25.8877²·2.44648·0.205189·0.8
+    '''   + 57.6·0.4·(57.6 - 51.7754)·2.17111 = 1567.53 + 1599.36 + 1076.57 + 291.33 = 4534.79;
+    ''' σ = 4000/4534.79 = 0.88207 -> 88.2 %, условие выполнено.
+    ''' </summary>
+    <Fact>
+    Sub NesimmetrichnyySvarnoyDvutavr_DaetProcentIVyvod_IOtchet()
+        SvarnoyDvutavr(60, 30, 20, 1.2D, 0.8D)
+        Dim F As Form9 = Formy.Form9
+        Assert.StartsWith("Сварной двутавр НЕсимметричный", F.Label10.Text)
+        Assert.Equal(33.326D, F.N_C.Value)
+        Assert.Equal(63435.7D, F.N_Ix.Value)
+        F.N_Mx.Value = 40
+        F.N_Qx.Value = 30
+        F.N_Ryw.Value = 240
+        F.N_Ryf.Value = 240
+        F.N_E.Value = 206000
+        F.N_γc.Value = 1
+        Sobytie(F.Button5, "Click")
+        Assert.Equal((88.2).ToString() & " %", F.Label65.Text)
+        Assert.Equal(88, F.ProgressBar1.Value)
+        Assert.Equal("Сечение стенки удовлетворяет условию устойчивости", F.Label66.Text)
+        Assert.Equal(Color.DarkGreen, F.Label66.ForeColor)
+
+        Dim Otchet As String = Nothing
+        Dim Okna As List(Of String) = SDialogami(Sub() Sobytie(F.Button2, "Click"), DialogResult.OK,
+                                                 Sub(R As Form) Otchet = Formy.frmReport.RtfRep.Text)
+        Assert.Equal({"009. Проверка устойчивости стенки балки 2-го и 3-го классов"}, Okna)
+        For Each Chast As String In {" = 60 ", " = " & CSng(33.326).ToString() & " ", " = 63435" & (0.7).ToString().Substring(1) & " ",
+                                     " = 40 ", " = 30 ", " = 240 ", (88.2).ToString() & " %"}
+            Assert.Contains(Chast, Otchet)
+        Next
+    End Sub
+
+    ''' <summary>Расчет 9 не принимает сварной двутавр с более развитым растянутым (нижним) поясом.</summary>
+    <Fact>
+    Sub RazvityyRastyanutyyPoyas_Otklonyaetsya()
+        Dim F As Form9 = Formy.Form9
+        SvarnoyDvutavr(60, 30, 20, 1.2D, 0.8D)
+        Dim Okna As List(Of String) = SvarnoyDvutavr(60, 20, 30, 1.2D, 0.8D)
+        Assert.Contains("Данным типом расчета не допускается задание сечения с наиболее развитым растянутым поясом! Измените соответствующие характеристики.", Okna)
+        Assert.StartsWith("Сварной двутавр НЕсимметричный с более развитым сжатым", F.Label10.Text)
+        Assert.Equal(33.326D, F.N_C.Value)
+    End Sub
+
+End Class
