@@ -1,0 +1,33 @@
+Public Class OkraskaTest
+
+    Private Sub Dobavit(ByVal F As Form2, ByVal Vkladka As TabPage, ByVal Derevo As TreeView, ByVal Profil As String, ByVal L As String, ByVal N As String)
+        F.TabControl1.SelectedTab = Vkladka
+        Derevo.SelectedNode = Derevo.Nodes(0).Nodes.Cast(Of TreeNode)().First(Function(u) u.Text = Profil)
+        F.ToolStripTextBox1.Text = L
+        F.ToolStripTextBox2.Text = N
+        F.ToolStripMenuItem1.PerformClick()
+    End Sub
+
+    ''' <summary>
+    ''' Периметр двутавра и швеллера 2h + 4b - 2tw (см), на 1 м - в м²:
+    ''' 10Б1 (h 10, b 5.5, tw 0.41): 41.18 см -> 0.4118 м²/м, 6 м x 2 шт = 4.9416 м²;
+    ''' 10П (h 10, b 4.6, tw 0.45): 37.5 см -> 0.375 м²/м, 2.5 м x 4 шт = 3.75 м².
+    ''' </summary>
+    <Fact>
+    Sub DvaProfilya_DayutObshuyuPloshad_UdalenieEeUmenshaet()
+        Dim G As MDIParent1 = Formy.MDIParent1
+        G.Show()
+        G.TreeView1.SelectedNode = G.TreeView1.Nodes.Find("Узел16", True)(0)
+        Sobytie(G.TreeView1, "DoubleClick")
+        Dim F As Form2 = Formy.Form2
+        Sobytie(F.Button5, "Click")
+        Dobavit(F, F.TabPage2, F.TreeView1, "10Б1", "6", "2")
+        Dobavit(F, F.TabPage3, F.TreeView3, "10П", "2,5", "4")
+        Assert.Equal(2, F.DataGridView1.Rows.Count)
+        Assert.Equal(0.4118, CDbl(F.DataGridView1.Rows(0).Cells(F.Column6.Index).Value), 4)
+        Assert.Equal(Math.Round(4.9416 + 3.75, 3).ToString(), F.Label2.Text)
+        Sobytie(F.DataGridView1, "CellContentClick", New DataGridViewCellEventArgs(F.Column3.Index, 0))
+        Assert.Equal("3.75", F.Label2.Text.Replace(",", "."))
+    End Sub
+
+End Class
