@@ -14,4 +14,30 @@ Public Class GlavnoeOknoTest
         Assert.Same(Glavnoe, Formy.Form6.MdiParent)
     End Sub
 
+    <Fact>
+    Sub Button1_SvorachivaetIRazvorachivaetPanelDereva()
+        Dim Glavnoe As MDIParent1 = Formy.MDIParent1
+        Glavnoe.Show()
+        If Glavnoe.Panel1.Width = 20 Then Sobytie(Glavnoe.Button1, "Click")
+        Sobytie(Glavnoe.Button1, "Click")
+        Assert.Equal(20, Glavnoe.Panel1.Width)
+        Assert.False(Glavnoe.TreeView1.Visible)
+        Sobytie(Glavnoe.Button1, "Click")
+        Assert.Equal(550, Glavnoe.Panel1.Width)
+        Assert.True(Glavnoe.TreeView1.Visible)
+    End Sub
+
+    <Fact>
+    Sub NeGotovyyUzel_V_Razrabotke_IZakrytVseRaschety()
+        Dim Glavnoe As MDIParent1 = Formy.MDIParent1
+        Glavnoe.Show()
+        Glavnoe.TreeView1.SelectedNode = Glavnoe.TreeView1.Nodes.Find("Узел12", True)(0)
+        Assert.Equal({"В разработке ..."}, SDialogami(Sub() Sobytie(Glavnoe.TreeView1, "DoubleClick")))
+        Glavnoe.TreeView1.SelectedNode = Glavnoe.TreeView1.Nodes.Find("Узел17", True)(0)
+        Sobytie(Glavnoe.TreeView1, "DoubleClick")
+        Assert.NotEmpty(Glavnoe.MdiChildren)
+        Glavnoe.ЗакрытьВсеРасчетыToolStripMenuItem.PerformClick()
+        Assert.Empty(Glavnoe.MdiChildren)
+    End Sub
+
 End Class
