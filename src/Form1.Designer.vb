@@ -418,11 +418,11 @@ Partial Class Form1
         Me.NumericUpDown3.DecimalPlaces = 2
         Me.NumericUpDown3.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(204, Byte))
         Me.NumericUpDown3.Increment = New Decimal(New Integer() {0, 0, 0, 0})
-        Me.NumericUpDown3.Location = New System.Drawing.Point(280, 128)
+        Me.NumericUpDown3.Location = New System.Drawing.Point(260, 128)
         Me.NumericUpDown3.Maximum = New Decimal(New Integer() {-727379969, 232, 0, 0})
         Me.NumericUpDown3.Name = "NumericUpDown3"
         Me.NumericUpDown3.ReadOnly = True
-        Me.NumericUpDown3.Size = New System.Drawing.Size(91, 21)
+        Me.NumericUpDown3.Size = New System.Drawing.Size(111, 21)
         Me.NumericUpDown3.TabIndex = 3
         Me.NumericUpDown3.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
         Me.NumericUpDown3.ThousandsSeparator = True
