@@ -462,7 +462,6 @@ Partial Class Form11
         Me.N_t.Maximum = New Decimal(New Integer() {4, 0, 0, 0})
         Me.N_t.Minimum = New Decimal(New Integer() {2, 0, 0, 65536})
         Me.N_t.Name = "N_t"
-        Me.N_t.ReadOnly = True
         Me.N_t.Size = New System.Drawing.Size(91, 21)
         Me.N_t.TabIndex = 222
         Me.N_t.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
@@ -503,7 +502,6 @@ Partial Class Form11
         Me.N_Aef.Maximum = New Decimal(New Integer() {10, 0, 0, 0})
         Me.N_Aef.Minimum = New Decimal(New Integer() {1, 0, 0, 0})
         Me.N_Aef.Name = "N_Aef"
-        Me.N_Aef.ReadOnly = True
         Me.N_Aef.Size = New System.Drawing.Size(91, 21)
         Me.N_Aef.TabIndex = 219
         Me.N_Aef.TextAlign = System.Windows.Forms.HorizontalAlignment.Center

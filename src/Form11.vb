@@ -66,6 +66,17 @@ Public Class Form11
             Call R_011()
         End If
     End Sub
+
+    Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
+        ' The same class check as Button5, since the report runs R_011 first.
+        If CMB_Class.Text = Nothing Then
+            MsgBox("Выберите класс балки!", vbCritical + vbOKOnly, "Ошибка")
+        Else
+            Call Zapolnenie_Otcheta_011()
+            frmReport.Text = "011. Проверка устойчивости сжатого пояса балки"
+            frmReport.ShowDialog()
+        End If
+    End Sub
 #End Region
 
 #Region "Чекбокс"

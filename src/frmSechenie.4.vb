@@ -5,7 +5,7 @@ Partial Public Class frmSechenie
     ''' <summary>
     ''' Confirms the chosen section and copies its picture, name and properties into the form
     ''' selected by NomerRascheta. Each block writes the values first, enables that form's Timer1 to
-    ''' start its calculation, then closes this form. A NomerRascheta outside 1 to 10 matches no
+    ''' start its calculation, then closes this form. A NomerRascheta outside 1 to 11 matches no
     ''' block, so nothing is copied and this form stays open.
     ''' </summary>
     Private Sub Button55_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button55.Click
@@ -570,6 +570,46 @@ Partial Public Class frmSechenie
                 End If
             End If
             Form10.Timer1.Enabled = True
+            Me.Close()
+        End If
+
+        '-----------------------------------------------------------------------------------
+        If NomerRascheta = 11 Then
+            If GroupBox1.Visible = True Then
+                Form11.PictureBox2.Image = My.Resources.Resource1._000_Dvutavr
+                Form11.Label10.Text = "Прокатный двутавр " & TreeView1.SelectedNode.Text
+                Form11.N_Ix.Value = ListView1.Items(4).SubItems(2).Text
+                Form11.N_h.Value = ListView1.Items(24).SubItems(2).Text
+                Form11.N_Tf1.Value = ListView1.Items(27).SubItems(2).Text
+                Form11.N_Tf2.Value = ListView1.Items(28).SubItems(2).Text
+                Form11.N_Tw.Value = ListView1.Items(29).SubItems(2).Text
+                Form11.N_Bf1.Value = ListView1.Items(25).SubItems(2).Text
+                Form11.N_C.Value = CDec(ListView1.Items(24).SubItems(2).Text) / 2
+                Form11.N_R.Value = ListView1.Items(31).SubItems(2).Text
+            ElseIf GroupBox2.Visible = True Then
+                Form11.PictureBox2.Image = My.Resources.Resource1._000_Dvut_nesimm
+                Form11.Label10.Text = "Сварной двутавр"
+                Form11.N_Ix.Value = ListView1.Items(4).SubItems(2).Text
+                Form11.N_h.Value = ListView1.Items(24).SubItems(2).Text
+                Form11.N_Tf1.Value = ListView1.Items(27).SubItems(2).Text
+                Form11.N_Tf2.Value = ListView1.Items(28).SubItems(2).Text
+                Form11.N_Tw.Value = ListView1.Items(29).SubItems(2).Text
+                Form11.N_Bf1.Value = ListView1.Items(25).SubItems(2).Text
+                Form11.N_C.Value = ListView1.Items(1).SubItems(2).Text
+                Form11.N_R.Value = ListView1.Items(31).SubItems(2).Text
+            Else
+                Form11.PictureBox2.Image = My.Resources.Resource1._000_Schvell
+                Form11.Label10.Text = "Швеллер " & TreeView2.SelectedNode.Text
+                Form11.N_Ix.Value = ListView1.Items(4).SubItems(2).Text
+                Form11.N_h.Value = ListView1.Items(24).SubItems(2).Text
+                Form11.N_Tf1.Value = ListView1.Items(27).SubItems(2).Text
+                Form11.N_Tf2.Value = ListView1.Items(28).SubItems(2).Text
+                Form11.N_Tw.Value = ListView1.Items(29).SubItems(2).Text
+                Form11.N_Bf1.Value = ListView1.Items(25).SubItems(2).Text
+                Form11.N_C.Value = CDec(ListView1.Items(24).SubItems(2).Text) / 2
+                Form11.N_R.Value = ListView1.Items(31).SubItems(2).Text
+            End If
+            Form11.Timer1.Enabled = True
             Me.Close()
         End If
     End Sub
