@@ -190,6 +190,18 @@ Public Class Form11
     Private Sub N_t_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles N_t.LostFocus
         N_t.BackColor = Color.Cornsilk
     End Sub
+
+    Private Sub Timer1_Tick(ByVal sender As Object, ByVal e As System.EventArgs) Handles Timer1.Tick
+        ibln = Not ibln
+        iTick = iTick + 1
+        For Each Pole As NumericUpDown In {N_Ix, N_h, N_Tf1, N_Tf2, N_Tw, N_Bf1, N_C, N_R}
+            Pole.BackColor = IIf(iTick = 10, Color.Cornsilk, IIf(ibln = True, Color.LightGreen, Color.Yellow))
+        Next
+        If iTick = 10 Then
+            Timer1.Enabled = False
+            iTick = 1
+        End If
+    End Sub
 #End Region
 
     Private Sub PictureBox23_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox23.Click
