@@ -23,7 +23,8 @@ Module Pomoshnik
     End Sub
 
     ''' <summary>
-    ''' Выполняет действие, закрывая каждое открытое им модальное окно с ответом Otvet.
+    ''' Выполняет действие, закрывая каждое открытое им модальное окно с ответом Otvet
+    ''' (немодальные формы, например открытые переходом между расчетами, остаются).
     ''' Возвращает тексты окон: для MsgBox - текст сообщения, для формы - ее заголовок.
     ''' Obrabotka, если задана, получает окно до закрытия.
     ''' </summary>
@@ -33,7 +34,7 @@ Module Pomoshnik
         Dim T As New Timer With {.Interval = 50}
         AddHandler T.Tick, Sub()
                                For Each F As Form In Application.OpenForms.Cast(Of Form)().ToList()
-                                   If Byli.Contains(F) OrElse Not F.Visible Then Continue For
+                                   If Byli.Contains(F) OrElse Not F.Visible OrElse Not F.Modal Then Continue For
                                    Byli.Add(F)
                                    Dim Pole As FieldInfo = F.GetType().GetField("msgbox_text", BindingFlags.Instance Or BindingFlags.NonPublic)
                                    Teksty.Add(If(Pole IsNot Nothing, CStr(Pole.GetValue(F)), F.Text))

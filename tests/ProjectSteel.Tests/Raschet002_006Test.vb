@@ -1,5 +1,3 @@
-Imports System.Reflection
-
 ''' <summary>
 ''' Расчеты 002 (Form3, Module_002), 003 (frm003, Module003), 004 (Form4, Module004),
 ''' 005 (Form5, Module005) и 006 (Form6, Module006) от запуска программы: форма открывается из
@@ -22,32 +20,6 @@ Public Class Raschet002_006Test
         Glavnoe.TreeView1.SelectedNode = Glavnoe.TreeView1.Nodes.Find(Uzel, True)(0)
         Sobytie(Glavnoe.TreeView1, "DoubleClick")
     End Sub
-
-    ''' <summary>
-    ''' Вспомогательная (не из Pomoshnik): выполняет действие, отвечая "Да" только на MsgBox.
-    ''' SDialogami закрыл бы и форму, которую переход открывает немодально.
-    ''' </summary>
-    Private Function SOtvetomDa(ByVal Deystvie As Action) As List(Of String)
-        Dim Teksty As New List(Of String)
-        Dim T As New Timer With {.Interval = 50}
-        AddHandler T.Tick, Sub()
-                               For Each F As Form In Application.OpenForms.Cast(Of Form)().ToList()
-                                   Dim Pole As FieldInfo = F.GetType().GetField("msgbox_text", BindingFlags.Instance Or BindingFlags.NonPublic)
-                                   If Pole Is Nothing OrElse Not F.Visible Then Continue For
-                                   Teksty.Add(CStr(Pole.GetValue(F)))
-                                   F.DialogResult = DialogResult.Yes
-                                   F.Close()
-                               Next
-                           End Sub
-        T.Start()
-        Try
-            Deystvie()
-        Finally
-            T.Stop()
-            T.Dispose()
-        End Try
-        Return Teksty
-    End Function
 
     ''' <summary>Щелчок по картинке сечения формы: frmSechenie, сварной двутавр или короб, "Применить".</summary>
     Private Sub PrimenitSechenie(ByVal Kartinka As PictureBox, ByVal Korob As Boolean)
@@ -95,7 +67,7 @@ Public Class Raschet002_006Test
         Dim F6 As Form6 = Formy.Form6
         Sobytie(F6.PictureBox23, "Click")
         Assert.Equal({"Перейти к указанному расчету? Текущий расчет будет свернут, к нему можно будет вернуться позднее."},
-                     SOtvetomDa(Sub() Sobytie(F6.Button1, "Click")).ToArray())
+                     SDialogami(Sub() Sobytie(F6.Button1, "Click"), DialogResult.Yes).ToArray())
         Dim F As Form3 = Formy.Form3
         Assert.True(F.Visible)
         Assert.False(F6.Visible)
@@ -137,7 +109,7 @@ Public Class Raschet002_006Test
         Otkryt("Узел11")
         Dim F11 As Form11 = Formy.Form11
         Assert.Equal({"Перейти к указанному расчету? Текущий расчет будет свернут, к нему можно будет вернуться позднее."},
-                     SOtvetomDa(Sub() Sobytie(F11.Button1, "Click")).ToArray())
+                     SDialogami(Sub() Sobytie(F11.Button1, "Click"), DialogResult.Yes).ToArray())
         Dim F As frm003 = Formy.frm003
         Assert.True(F.Visible)
         Assert.Equal(3, CInt(NomerRascheta))
