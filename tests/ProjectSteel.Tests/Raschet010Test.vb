@@ -107,12 +107,19 @@ Public Class Raschet010Test
     End Sub
 
     <Fact>
-    Sub BezKlassa_OtkazIBezRascheta()
+    Sub IzForm8_BezKlassa_OtkazIBezRascheta()
+        ' Form10 открывается ссылкой Form8 (Button4 на панели переходов).
         Dim Glavnoe As MDIParent1 = Formy.MDIParent1
         Glavnoe.Show()
-        Glavnoe.TreeView1.SelectedNode = Glavnoe.TreeView1.Nodes.Find("Узел27", True)(0)
+        Glavnoe.TreeView1.SelectedNode = Glavnoe.TreeView1.Nodes.Find("Узел9", True)(0)
         Sobytie(Glavnoe.TreeView1, "DoubleClick")
+        Dim F8 As Form8 = Formy.Form8
+        Sobytie(F8.PictureBox23, "Click")
+        SDialogami(Sub() Sobytie(F8.Button4, "Click"), DialogResult.Yes)
         Dim F As Form10 = Formy.Form10
+        Assert.True(F.Visible)
+        Assert.False(F8.Visible)
+        Assert.Equal(10, CInt(NomerRascheta))
         F.CMB_Class.SelectedIndex = -1
         F.Label66.Text = ""
         Assert.Equal({"Выберите класс балки!"}, SDialogami(Sub() Sobytie(F.Button5, "Click")).ToArray())
