@@ -1,26 +1,50 @@
-' Временная заготовка: объявляет члены, которые использует остальной код.
-Public Class Form7
+Partial Public Class Form7
     Inherits System.Windows.Forms.Form
-    Friend WithEvents CheckBox1 As New System.Windows.Forms.CheckBox
-    Friend WithEvents CheckBox2 As New System.Windows.Forms.CheckBox
-    Friend WithEvents Label10 As New System.Windows.Forms.Label
-    Friend WithEvents Label52 As New System.Windows.Forms.Label
-    Friend WithEvents Label56 As New System.Windows.Forms.Label
-    Friend WithEvents Label57 As New System.Windows.Forms.Label
-    Friend WithEvents N_Bf As New System.Windows.Forms.NumericUpDown
-    Friend WithEvents N_E As New System.Windows.Forms.NumericUpDown
-    Friend WithEvents N_Lef As New System.Windows.Forms.NumericUpDown
-    Friend WithEvents N_Mx As New System.Windows.Forms.NumericUpDown
-    Friend WithEvents N_Qx As New System.Windows.Forms.NumericUpDown
-    Friend WithEvents N_Ry As New System.Windows.Forms.NumericUpDown
-    Friend WithEvents N_Tf As New System.Windows.Forms.NumericUpDown
-    Friend WithEvents N_Tw As New System.Windows.Forms.NumericUpDown
-    Friend WithEvents N_Wx As New System.Windows.Forms.NumericUpDown
-    Friend WithEvents N_Yc As New System.Windows.Forms.NumericUpDown
-    Friend WithEvents N_Yf As New System.Windows.Forms.NumericUpDown
-    Friend WithEvents N_h As New System.Windows.Forms.NumericUpDown
-    Friend WithEvents N_δ2 As New System.Windows.Forms.NumericUpDown
-    Friend WithEvents PictureBox2 As New System.Windows.Forms.PictureBox
-    Friend WithEvents ProgressBar1 As New System.Windows.Forms.ProgressBar
-    Friend WithEvents Timer1 As New System.Windows.Forms.Timer
+
+
+    Private Sub PictureBox2_Click(ByVal sender As Object, ByVal e As EventArgs) Handles PictureBox2.Click
+        frmSechenie.ShowDialog()
+    End Sub
+
+
+    ''' <summary>
+    ''' Flashes the five section fields between two colours on each tick, then restores Cornsilk,
+    ''' as Form6 does after a section is applied.
+    ''' </summary>
+    Private Sub Timer1_Tick(ByVal sender As Object, ByVal e As System.EventArgs) Handles Timer1.Tick
+        ibln = Not ibln
+        iTick = iTick + 1
+        N_Wx.BackColor = IIf(ibln = True, Color.LightGreen, Color.Yellow)
+        N_h.BackColor = IIf(ibln = True, Color.LightGreen, Color.Yellow)
+        N_Tw.BackColor = IIf(ibln = True, Color.LightGreen, Color.Yellow)
+        N_Tf.BackColor = IIf(ibln = True, Color.LightGreen, Color.Yellow)
+        N_Bf.BackColor = IIf(ibln = True, Color.LightGreen, Color.Yellow)
+
+        If iTick = 10 Then
+            Timer1.Enabled = False
+            iTick = 1
+            N_Wx.BackColor = Color.Cornsilk
+            N_h.BackColor = Color.Cornsilk
+            N_Tw.BackColor = Color.Cornsilk
+            N_Tf.BackColor = Color.Cornsilk
+            N_Bf.BackColor = Color.Cornsilk
+        End If
+    End Sub
+
+
+#Region "Кнопки"
+
+    Private Sub Button5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button5.Click
+        R_007()
+    End Sub
+
+    Private Sub Button2_Click(ByVal sender As Object, ByVal e As EventArgs) Handles Button2.Click
+        Zapolnenie_Otcheta_007()
+        frmReport.Text = "007. Проверка общей устойчивости балки 2-го и 3-го классов"
+        frmReport.ShowDialog()
+    End Sub
+
+#End Region
+
+
 End Class

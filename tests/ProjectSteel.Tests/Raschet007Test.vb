@@ -1,0 +1,97 @@
+''' <summary>
+''' Расчет 007 (Form7, Module007): общая устойчивость балки 2-го и 3-го классов.
+''' Сечение - сварной симметричный двутавр через frmSechenie: h = 50, bf = 20, tf = 1,2, tw = 0,8 см.
+''' Ручной счет:
+'''   Ix = 2·20·1,2·(1,2²/12 + 24,4²) + 0,8·47,6³/12 = 28583,04 + 7190,01 = 35773,05 см4;
+'''   Wx = 35773,05/25 = 1430,9 см3;
+'''   Mx = 30 т·м, Qx = 30 т, Ry = 245/98,1 = 2,49745 т/см2, Rs = 0,58·Ry = 1,44852, E = 206000/98,1 = 2099,9;
+'''   γc = γf = δ2 = 1; Af = 24, Aw = 47,6·0,8 = 38,08 см2, Af/Aw = 0,63025;
+'''   cx = 1,12 + (0,63025 - 0,5)·(1,07 - 1,12)/0,5 = 1,10697 (< 1,15γf);
+'''   β = 1 - 0,2/0,88025·(30/38,08/1,44852)^4 = 1 - 0,22721·0,08750 = 0,98012;
+'''   c1x: (4) 3000/1430,9/2,49745 = 0,83949, (5) β·cx = 1,08497 -> c1x = 1,08497;
+'''   δ = 1 - 0,6·0,08497/0,10697 = 0,52343;
+'''   bf/tf = 16,667, h' = 48,8, bf/h' = 0,40984 (h'/bf = 2,44 в пределах 1..6);
+'''   λub = (0,35 + 0,0032·16,667 + 0,40984·(0,76 - 0,02·16,667))·√(2,49745/(3000/1430,9)) = 0,57820·1,09142 = 0,63106;
+'''   λb = Lef·100/20·√(2,49745/2099,9) = Lef·5·0,034487.
+''' </summary>
+Public Class Raschet007Test
+
+    ''' <summary>Открывает Form7 из дерева (Узел15) и применяет к нему сварной двутавр через frmSechenie.</summary>
+    Private Function Form7SSecheniem(ByVal Lef As Decimal) As Form7
+        Dim Glavnoe As MDIParent1 = Formy.MDIParent1
+        Glavnoe.Show()
+        Glavnoe.TreeView1.SelectedNode = Glavnoe.TreeView1.Nodes.Find("Узел15", True)(0)
+        Sobytie(Glavnoe.TreeView1, "DoubleClick")
+        Dim F As Form7 = Formy.Form7
+        Assert.True(F.Visible)
+        SDialogami(Sub() Sobytie(F.PictureBox2, "Click"), DialogResult.Cancel,
+                   Sub(Okno)
+                       Dim S As frmSechenie = TryCast(Okno, frmSechenie)
+                       If S Is Nothing Then Return
+                       Sobytie(S.Button2, "Click")
+                       S.CheckBox1.Checked = False
+                       S.NumericUpDown1.Value = 50
+                       S.NumericUpDown2.Value = 20
+                       S.NumericUpDown3.Value = 20
+                       S.NumericUpDown4.Value = 1.2D
+                       S.NumericUpDown5.Value = 1.2D
+                       S.NumericUpDown6.Value = 0.8D
+                       Sobytie(S.Button_dv1, "Click")
+                       Sobytie(S.Button55, "Click")
+                   End Sub)
+        Assert.Equal("Расчетное сечение: сварной двутавр симметричный", F.Label10.Text)
+        Assert.Equal(1430.9D, F.N_Wx.Value)
+        Assert.Equal(48.8D, F.N_h.Value - F.N_Tf.Value)
+        F.CheckBox1.Checked = False
+        F.CheckBox2.Checked = False
+        F.N_Mx.Value = 30
+        F.N_Qx.Value = 30
+        F.N_Ry.Value = 245
+        F.N_E.Value = 206000
+        F.N_Yc.Value = 1
+        F.N_Yf.Value = 1
+        F.N_δ2.Value = 1
+        F.N_Lef.Value = Lef
+        Return F
+    End Function
+
+    <Fact>
+    Sub SvarnoyDvutavr_UstoychivostObespechena_IOtchet()
+        Dim F As Form7 = Form7SSecheniem(1.5D)
+        Assert.Empty(SDialogami(Sub() Sobytie(F.Button5, "Click")))
+
+        ' λb = 1,5·5·0,034487 = 0,25865; λb/(δ·λub) = 0,25865/(0,52343·0,63106) = 78,30 %.
+        Assert.Equal(CStr(78.3) & " %", F.Label57.Text)
+        Assert.Equal(78, F.ProgressBar1.Value)
+        Assert.Equal("Сечение удовлетворяет условию устойчивости", F.Label56.Text)
+        Assert.Equal(Color.DarkGreen, F.Label56.ForeColor)
+        Assert.Equal("", F.Label52.Text)
+
+        ' Пояснительная записка: исходные данные (Wx, h, Ry, E, Lef) и результат.
+        Dim Tekst As String = Nothing
+        Dim Okna As List(Of String) = SDialogami(Sub() Sobytie(F.Button2, "Click"), DialogResult.OK,
+                                                 Sub(Okno) If Okno Is Formy.frmReport Then Tekst = Formy.frmReport.RtfRep.Text)
+        Assert.Equal({"007. Проверка общей устойчивости балки 2-го и 3-го классов"}, Okna.ToArray())
+        Assert.Contains(" = " & CStr(1430.9) & " ", Tekst)
+        Assert.Contains("h = 50 ", Tekst)
+        Assert.Contains(" = 245 ", Tekst)
+        Assert.Contains(" = 206000 ", Tekst)
+        Assert.Contains(" = " & CStr(1.5) & " ", Tekst)
+        Assert.Contains(" = " & CStr(0.2586), Tekst)
+        Assert.Contains(CStr(78.3) & " %", Tekst)
+    End Sub
+
+    <Fact>
+    Sub SvarnoyDvutavr_UstoychivostNeObespechena_KrasnyyVyvod()
+        Dim F As Form7 = Form7SSecheniem(3D)
+        Assert.Empty(SDialogami(Sub() Sobytie(F.Button5, "Click")))
+
+        ' λb = 3·5·0,034487 = 0,51730; 0,51730/(0,52343·0,63106) = 156,61 % > 100.
+        Assert.Equal(CStr(156.6) & " %", F.Label57.Text)
+        Assert.Equal(Color.Red, F.Label57.ForeColor)
+        Assert.Equal("Сечение НЕ удовлетворяет условию устойчивости", F.Label56.Text)
+        Assert.Equal(Color.Red, F.Label56.ForeColor)
+        Assert.Equal(157, F.ProgressBar1.Maximum)
+    End Sub
+
+End Class
