@@ -66,6 +66,17 @@ Public Class Form11
             Call R_011()
         End If
     End Sub
+
+    Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
+        ' The same class check as Button5, since the report runs R_011 first.
+        If CMB_Class.Text = Nothing Then
+            MsgBox("Выберите класс балки!", vbCritical + vbOKOnly, "Ошибка")
+        Else
+            Call Zapolnenie_Otcheta_011()
+            frmReport.Text = "011. Проверка устойчивости сжатого пояса балки"
+            frmReport.ShowDialog()
+        End If
+    End Sub
 #End Region
 
 #Region "Чекбокс"
@@ -178,6 +189,18 @@ Public Class Form11
     End Sub
     Private Sub N_t_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles N_t.LostFocus
         N_t.BackColor = Color.Cornsilk
+    End Sub
+
+    Private Sub Timer1_Tick(ByVal sender As Object, ByVal e As System.EventArgs) Handles Timer1.Tick
+        ibln = Not ibln
+        iTick = iTick + 1
+        For Each Pole As NumericUpDown In {N_Ix, N_h, N_Tf1, N_Tf2, N_Tw, N_Bf1, N_C, N_R}
+            Pole.BackColor = IIf(iTick = 10, Color.Cornsilk, IIf(ibln = True, Color.LightGreen, Color.Yellow))
+        Next
+        If iTick = 10 Then
+            Timer1.Enabled = False
+            iTick = 1
+        End If
     End Sub
 #End Region
 
