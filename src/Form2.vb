@@ -42,6 +42,8 @@ Public Class Form2
         End If
         ' Выбор того же узла в frmSechenie заполняет строки 24-32 таблицы: h, b1, b2, tf1, tf2, tw.
         Dim Istochnik As TreeView = IIf(Derevo Is TreeView1, frmSechenie.TreeView1, frmSechenie.TreeView2)
+        ' Дерево frmSechenie выбирает узел (и заполняет таблицу) только когда создано его окно.
+        Dim Okno As IntPtr = Istochnik.Handle
         Istochnik.SelectedNode = Nothing
         Istochnik.SelectedNode = Istochnik.Nodes(Uzel.Parent.Index).Nodes(Uzel.Index)
         With frmSechenie.ListView1
