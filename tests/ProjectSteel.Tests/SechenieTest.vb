@@ -8,6 +8,13 @@ Public Class SechenieTest
         Sobytie(Glavnoe.TreeView1, "DoubleClick")
     End Sub
 
+    Private Sub SvarnoyDvutavr(ByVal S As frmSechenie)
+        Sobytie(S.Button2, "Click")
+        S.NumericUpDown1.Value = 40 : S.NumericUpDown2.Value = 20 : S.NumericUpDown3.Value = 20
+        S.NumericUpDown4.Value = 1.2D : S.NumericUpDown5.Value = 1.2D : S.NumericUpDown6.Value = 0.8D
+        Sobytie(S.Button_dv1, "Click")
+    End Sub
+
     Private Function Stroka(ByVal S As frmSechenie, ByVal I As Integer) As String
         Return S.ListView1.Items(I).SubItems(2).Text
     End Function
@@ -15,7 +22,7 @@ Public Class SechenieTest
     <Fact>
     Sub ProkatnyyDvutavr_ZapolnyaetTablicu_IPrimenyaetsyaKForm6()
         OtkrytRaschet("Узел7")
-        Dim h, b, tf, tw, Ix, Wx, Ix26020, h26020, tf26020, PosleGruppy As String
+        Dim h, b, tf, Ix, Wx, h26020, tf26020, PosleGruppy As String
         Dim Knopka, KnopkaPosleGruppy As Boolean
         SDialogami(Sub() Sobytie(Formy.Form6.PictureBox2, "Click"), DialogResult.Cancel,
                    Sub(F)
@@ -28,7 +35,7 @@ Public Class SechenieTest
                        PosleGruppy = Stroka(S, 24) : KnopkaPosleGruppy = S.Button55.Enabled
                        ' 20Б1 по СТО АСЧМ 20-93
                        S.TreeView1.SelectedNode = S.TreeView1.Nodes.Find("Узел10", True)(0)
-                       h = Stroka(S, 24) : b = Stroka(S, 25) : tf = Stroka(S, 27) : tw = Stroka(S, 29)
+                       h = Stroka(S, 24) : b = Stroka(S, 25) : tf = Stroka(S, 27)
                        Ix = Stroka(S, 4) : Wx = Stroka(S, 6)
                        Knopka = S.Button55.Enabled
                        Sobytie(S.Button55, "Click")
@@ -50,6 +57,33 @@ Public Class SechenieTest
         Assert.Equal(0.8D, Formy.Form6.N_Tf.Value) : Assert.Equal(0.55D, Formy.Form6.N_Tw.Value)
         Assert.InRange(Formy.Form6.N_Ix.Value, 1844.2D, 1844.35D)
         Assert.EndsWith("20Б1", Formy.Form6.Label10.Text)
+    End Sub
+
+    <Fact>
+    Sub ParametricheskieSecheniya_SvarnoyDvutavr_BezRascheta()
+        OtkrytRaschet("Узел7")
+        Dim hForm6 As Decimal = Formy.Form6.N_h.Value
+        Dim Ix As String = Nothing
+        SDialogami(Sub() OtkrytRaschet("Узел14"), DialogResult.Cancel,
+                   Sub(F)
+                       Dim S As frmSechenie = DirectCast(F, frmSechenie)
+                       SvarnoyDvutavr(S)
+                       Ix = Stroka(S, 4)
+                       Sobytie(S.Button55, "Click")
+                   End Sub)
+        ' Сварной двутавр h = 40, b1 = b2 = 20, tf1 = tf2 = 1.2, tw = 0.8 см:
+        ' Ix = b h³/12 - (b - tw)(h - 2tf)³/12 = 20 · 40³/12 - 19.2 · 37.6³/12
+        '    = 106666.67 - 85051.80 = 21614.87 см⁴
+        Assert.InRange(CDbl(Ix), 21614.8, 21614.95)
+        ' "Применить к расчету" здесь ничего не копирует.
+        Assert.Equal(hForm6, Formy.Form6.N_h.Value)
+        ' Потом выбор сечения в расчете работает, как прежде.
+        SDialogami(Sub() Sobytie(Formy.Form6.PictureBox2, "Click"), DialogResult.Cancel,
+                   Sub(F)
+                       SvarnoyDvutavr(DirectCast(F, frmSechenie))
+                       Sobytie(DirectCast(F, frmSechenie).Button55, "Click")
+                   End Sub)
+        Assert.Equal(40D, Formy.Form6.N_h.Value)
     End Sub
 
 End Class
