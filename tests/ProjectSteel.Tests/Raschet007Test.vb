@@ -1,6 +1,6 @@
 ''' <summary>
 ''' Расчет 007 (Form7, Module007): общая устойчивость балки 2-го и 3-го классов.
-''' Сечение - сварной симметричный двутавр через frmSechenie: h = 50, bf = 20, tf = 1,2, tw = 0,8 см.
+''' Сварные случаи: симметричный двутавр через frmSechenie: h = 50, bf = 20, tf = 1,2, tw = 0,8 см.
 ''' Ручной счет:
 '''   Ix = 2·20·1,2·(1,2²/12 + 24,4²) + 0,8·47,6³/12 = 28583,04 + 7190,01 = 35773,05 см4;
 '''   Wx = 35773,05/25 = 1430,9 см3;
@@ -16,14 +16,19 @@
 ''' </summary>
 Public Class Raschet007Test
 
-    ''' <summary>Открывает Form7 из дерева (Узел15) и применяет к нему сварной двутавр через frmSechenie.</summary>
-    Private Function Form7SSecheniem(ByVal Lef As Decimal) As Form7
+    ''' <summary>Открывает Form7 из дерева главного окна (Узел15), как пользователь.</summary>
+    Private Sub OtkrytForm7()
         Dim Glavnoe As MDIParent1 = Formy.MDIParent1
         Glavnoe.Show()
         Glavnoe.TreeView1.SelectedNode = Glavnoe.TreeView1.Nodes.Find("Узел15", True)(0)
         Sobytie(Glavnoe.TreeView1, "DoubleClick")
+        Assert.True(Formy.Form7.Visible)
+    End Sub
+
+    ''' <summary>Открывает Form7 из дерева (Узел15) и применяет к нему сварной двутавр через frmSechenie.</summary>
+    Private Function Form7SSecheniem(ByVal Lef As Decimal) As Form7
+        OtkrytForm7()
         Dim F As Form7 = Formy.Form7
-        Assert.True(F.Visible)
         SDialogami(Sub() Sobytie(F.PictureBox2, "Click"), DialogResult.Cancel,
                    Sub(Okno)
                        Dim S As frmSechenie = TryCast(Okno, frmSechenie)
@@ -54,6 +59,51 @@ Public Class Raschet007Test
         F.N_Lef.Value = Lef
         Return F
     End Function
+
+    ''' <summary>
+    ''' Прокатный двутавр 20Б1 (СТО АСЧМ 20-93) из дерева frmSechenie: h = 20, bf = 10, tf = 0,8, tw = 0,55 см,
+    ''' Wx = 184,43 см3 (ручной счет Ix = 1844,26 в SechenieTest). Qx = 0 - формула чистого изгиба.
+    ''' </summary>
+    <Fact>
+    Sub ProkatnyyDvutavr_ChistyyIzgib_SovpadaetSRuchnymSchetom()
+        OtkrytForm7()
+        Dim F As Form7 = Formy.Form7
+        SDialogami(Sub() Sobytie(F.PictureBox2, "Click"), DialogResult.Cancel,
+                   Sub(Okno)
+                       Dim S As frmSechenie = TryCast(Okno, frmSechenie)
+                       If S Is Nothing Then Return
+                       Sobytie(S.Button1, "Click")
+                       ' Сначала сортамент, чтобы выбор размера вызвал AfterSelect, даже если 20Б1 уже был выбран.
+                       S.TreeView1.SelectedNode = S.TreeView1.Nodes.Find("Узел0", True)(0)
+                       S.TreeView1.SelectedNode = S.TreeView1.Nodes.Find("Узел10", True)(0)
+                       Sobytie(S.Button55, "Click")
+                   End Sub)
+        Assert.Equal("Расчетное сечение: прокатный двутавр 20Б1", F.Label10.Text)
+        Assert.Equal(184.43D, F.N_Wx.Value)
+        Assert.Equal(0.55D, F.N_Tw.Value)
+        Assert.False(F.CheckBox1.Enabled)
+        F.CheckBox2.Checked = False
+        F.N_Mx.Value = 3
+        F.N_Qx.Value = 0
+        F.N_Ry.Value = 245
+        F.N_E.Value = 206000
+        F.N_Yc.Value = 1
+        F.N_Yf.Value = 1
+        F.N_δ2.Value = 1
+        F.N_Lef.Value = 0.9D
+        Assert.Empty(SDialogami(Sub() Sobytie(F.Button5, "Click")))
+
+        ' Прокатный двутавр - таблица типа 1: Af = 8, Aw = 18,4·0,55 = 10,12, Af/Aw = 0,79051,
+        ' cx = 1,12 - 0,29051·0,1 = 1,09095; Qx = 0: β = 1, c1x = min(β·cx, cx) = cx, δ = 1 - 0,6 = 0,4.
+        ' bf/tf = 12,5 -> 15, h' = 19,2, bf/h' = 0,52083 (h'/bf = 1,92);
+        ' λub = (0,41 + 0,0032·15 + 0,52083·(0,73 - 0,016·15))·√(2,49745/(300/184,43))
+        '     = 0,71321·1,23909 = 0,88373;
+        ' λb = 0,9·100/10·0,034487 = 0,31038; λb/(δ·λub) = 0,31038/(0,4·0,88373) = 87,80 %.
+        Assert.Equal(CStr(87.8) & " %", F.Label57.Text)
+        Assert.Equal(88, F.ProgressBar1.Value)
+        Assert.Equal("Сечение удовлетворяет условию устойчивости", F.Label56.Text)
+        Assert.Equal("", F.Label52.Text)
+    End Sub
 
     <Fact>
     Sub SvarnoyDvutavr_UstoychivostObespechena_IOtchet()

@@ -68,6 +68,46 @@ Public Class Raschet009Test
         Next
     End Sub
 
+    ''' <summary>
+    ''' Прокатный двутавр 20Б1 (СТО АСЧМ 20-93): h 20, bf 10, tf 0.8, tw 0.55, R 1.1 см - симметричная формула
+    ''' σ = Mx / (Ryf·γc·hef²·tw·(r·Af1/Aw + α)).
+    ''' hef = 20 - 2·0.8 - 2·1.1 = 16.2, hw = 18.4, Aw = 18.4·0.55 = 10.12, Af1 = 10·0.8 = 8, Af1/Aw = 0.79051, r = 1;
+    ''' Ryw = Ryf = 240/98.1 = 2.44648, Rsw = 1.41896; λw = 16.2/0.55·√(240/206000) = 29.4545·0.034133 = 1.00537 (≤ 2.2);
+    ''' Q 8 т: τ = 8/10.12 = 0.79051, τ/Rsw = 0.55711; α (столбец 2.2, строки 0.5 и 0.6) = 0.203 + 0.5711·(0.186 - 0.203) = 0.193292;
+    ''' знаменатель = 2.44648·16.2²·0.55·(0.79051 + 0.19329) = 2.44648·262.44·0.55·0.98380 = 347.41;
+    ''' M 3 т·м: σ = 300/347.41 = 0.86353 -> 86.4 %, условие выполнено.
+    ''' </summary>
+    <Fact>
+    Sub ProkatnyyDvutavr_SimmetrichnayaFormula_SovpadaetSRuchnymSchetom()
+        Dim G As MDIParent1 = Formy.MDIParent1
+        G.Show()
+        G.TreeView1.SelectedNode = G.TreeView1.Nodes.Find("Узел10", True)(0)
+        Sobytie(G.TreeView1, "DoubleClick")
+        Dim F As Form9 = Formy.Form9
+        SDialogami(Sub() Sobytie(F.PictureBox2, "Click"), DialogResult.OK,
+                   Sub(Okno As Form)
+                       Dim S As frmSechenie = CType(Okno, frmSechenie)
+                       Sobytie(S.Button1, "Click")
+                       ' Сначала сортамент, чтобы выбор размера вызвал AfterSelect, даже если 20Б1 уже был выбран.
+                       S.TreeView1.SelectedNode = S.TreeView1.Nodes.Find("Узел0", True)(0)
+                       S.TreeView1.SelectedNode = S.TreeView1.Nodes.Find("Узел10", True)(0)
+                       Sobytie(S.Button55, "Click")
+                   End Sub)
+        Assert.Equal("Прокатный двутавр 20Б1", F.Label10.Text)
+        Assert.Equal(10D, F.N_C.Value)
+        Assert.Equal(1.1D, F.N_R.Value)
+        F.N_Mx.Value = 3
+        F.N_Qx.Value = 8
+        F.N_Ryw.Value = 240
+        F.N_Ryf.Value = 240
+        F.N_E.Value = 206000
+        F.N_γc.Value = 1
+        Sobytie(F.Button5, "Click")
+        Assert.Equal((86.4).ToString() & " %", F.Label65.Text)
+        Assert.Equal(86, F.ProgressBar1.Value)
+        Assert.Equal("Сечение стенки удовлетворяет условию устойчивости", F.Label66.Text)
+    End Sub
+
     ''' <summary>Расчет 9 не принимает сварной двутавр с более развитым растянутым (нижним) поясом.</summary>
     <Fact>
     Sub RazvityyRastyanutyyPoyas_Otklonyaetsya()

@@ -77,6 +77,42 @@ Public Class Raschet011Test
         Assert.Equal("Устойчивость сжатого пояса обеспечена", F.Label56.Text)
     End Sub
 
+    ''' <summary>
+    ''' Прокатный двутавр 60Б1 (СТО АСЧМ 20-93): h = 59,6, bf = 19,9, tf = 1,5, tw = 1, R = 2,2 см. Радиус закругления
+    ''' уменьшает обе ширины: hef = 59,6 - 1,5 - 1,5 - 2·2,2 = 52,2 см, bef = (19,9 - 1)/2 - 2,2 = 7,25 см.
+    ''' Ryw = Ryf = 390 МПа: √(390/206000) = 0,043511;
+    ''' λw = 52,2/1·0,043511 = 2,27127 (больше 2,2), λuf = 0,17 + 0,06·2,27127 = 0,30628;
+    ''' λf = 7,25/1,5·0,043511 = 0,21030; 0,21030/0,30628 = 68,66 % - обеспечена.
+    ''' </summary>
+    <Fact>
+    Sub ProkatnyyDvutavr_Klass23_RadiusVBefIHef()
+        Dim Glavnoe As MDIParent1 = Formy.MDIParent1
+        Glavnoe.Show()
+        Glavnoe.TreeView1.SelectedNode = Glavnoe.TreeView1.Nodes.Find("Узел11", True)(0)
+        Sobytie(Glavnoe.TreeView1, "DoubleClick")
+        Dim F As Form11 = Formy.Form11
+        SDialogami(Sub() Sobytie(F.PictureBox2, "Click"), DialogResult.OK,
+                   Sub(Okno As Form)
+                       Dim S As frmSechenie = CType(Okno, frmSechenie)
+                       Sobytie(S.Button1, "Click")
+                       ' Сначала сортамент, чтобы выбор размера вызвал AfterSelect, даже если 60Б1 уже был выбран.
+                       S.TreeView1.SelectedNode = S.TreeView1.Nodes.Find("Узел0", True)(0)
+                       S.TreeView1.SelectedNode = S.TreeView1.Nodes.Find("Узел28", True)(0)
+                       Sobytie(S.Button55, "Click")
+                   End Sub)
+        Assert.Equal("Прокатный двутавр 60Б1", F.Label10.Text)
+        Assert.Equal(2.2D, F.N_R.Value)
+        Assert.Equal(1.5D, F.N_Tf2.Value)
+        F.NDN_Ryw.Value = 390
+        F.NDN_Ryf.Value = 390
+        F.N_E.Value = 206000
+        F.CHK_Ugolok.Checked = False
+        F.CMB_Class.SelectedIndex = 1
+        Sobytie(F.Button5, "Click")
+        Assert.InRange(Ispolzovanie(F), 68.56, 68.76)
+        Assert.Equal("Устойчивость сжатого пояса обеспечена", F.Label56.Text)
+    End Sub
+
     <Fact>
     Sub BezKlassa_OtkazyvaetIRaschetIOtchet()
         Dim F As Form11 = Form11SSecheniem()
