@@ -53,8 +53,8 @@ Partial Public Class frmSechenie
         ' Button2 is not switched here, so it stays enabled for every calculation number.
         Button1.Enabled = IIf(NomerRascheta = 4, False, True)
         Button3.Enabled = IIf(NomerRascheta = 3 Or NomerRascheta = 4 Or NomerRascheta = 5 Or NomerRascheta = 8 Or NomerRascheta = 9, False, True)
-        Button4.Enabled = IIf(NomerRascheta = 4 Or NomerRascheta = 6 Or NomerRascheta = 8 Or NomerRascheta = 10, False, True)
-        Button5.Enabled = IIf(NomerRascheta = 6 Or NomerRascheta = 8 Or NomerRascheta = 10, False, True)
+        Button4.Enabled = IIf(NomerRascheta = 4 Or NomerRascheta = 6 Or NomerRascheta = 8 Or NomerRascheta = 10 Or NomerRascheta = 11, False, True)
+        Button5.Enabled = IIf(NomerRascheta = 6 Or NomerRascheta = 8 Or NomerRascheta = 10 Or NomerRascheta = 11, False, True)
         NumericUpDown3.Enabled = IIf(NomerRascheta = 3 Or NomerRascheta = 4 Or NomerRascheta = 6 Or NomerRascheta = 7, False, True)
         NumericUpDown5.Enabled = IIf(NomerRascheta = 3 Or NomerRascheta = 4 Or NomerRascheta = 6 Or NomerRascheta = 7 Or NomerRascheta = 8 Or NomerRascheta = 9, False, True)
 
