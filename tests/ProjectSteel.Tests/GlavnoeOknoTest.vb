@@ -8,8 +8,7 @@ Public Class GlavnoeOknoTest
         Assert.Equal("ProjectSteel 1.0.0", Glavnoe.Text)
         Assert.True(Glavnoe.TreeView1.Nodes.Count > 0)
         Assert.True(Glavnoe.MenuStrip.Items.Count > 0)
-        Glavnoe.TreeView1.SelectedNode = Glavnoe.TreeView1.Nodes.Find("Узел7", True)(0)
-        Sobytie(Glavnoe.TreeView1, "DoubleClick")
+        OtkrytIzDereva("Узел7")
         Assert.True(Formy.Form6.Visible)
         Assert.Same(Glavnoe, Formy.Form6.MdiParent)
     End Sub
@@ -30,11 +29,8 @@ Public Class GlavnoeOknoTest
     <Fact>
     Sub NeGotovyyUzel_V_Razrabotke_IZakrytVseRaschety()
         Dim Glavnoe As MDIParent1 = Formy.MDIParent1
-        Glavnoe.Show()
-        Glavnoe.TreeView1.SelectedNode = Glavnoe.TreeView1.Nodes.Find("Узел12", True)(0)
-        Assert.Equal({"В разработке ..."}, SDialogami(Sub() Sobytie(Glavnoe.TreeView1, "DoubleClick")))
-        Glavnoe.TreeView1.SelectedNode = Glavnoe.TreeView1.Nodes.Find("Узел17", True)(0)
-        Sobytie(Glavnoe.TreeView1, "DoubleClick")
+        Assert.Equal({"В разработке ..."}, SDialogami(Sub() OtkrytIzDereva("Узел12")))
+        OtkrytIzDereva("Узел17")
         Assert.NotEmpty(Glavnoe.MdiChildren)
         Glavnoe.ЗакрытьВсеРасчетыToolStripMenuItem.PerformClick()
         Assert.Empty(Glavnoe.MdiChildren)

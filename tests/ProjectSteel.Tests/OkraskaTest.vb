@@ -15,10 +15,7 @@ Public Class OkraskaTest
     ''' </summary>
     <Fact>
     Sub DvaProfilya_DayutObshuyuPloshad_UdalenieEeUmenshaet()
-        Dim G As MDIParent1 = Formy.MDIParent1
-        G.Show()
-        G.TreeView1.SelectedNode = G.TreeView1.Nodes.Find("Узел16", True)(0)
-        Sobytie(G.TreeView1, "DoubleClick")
+        OtkrytIzDereva("Узел16")
         Dim F As Form2 = Formy.Form2
         Sobytie(F.Button5, "Click")
         Dobavit(F, F.TabPage2, F.TreeView1, "10Б1", "6", "2")

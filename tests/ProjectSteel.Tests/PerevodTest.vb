@@ -6,12 +6,9 @@ Public Class PerevodTest
     ''' </summary>
     <Fact>
     Sub KajdayaVelichina_PerevoditsyaVObeStorony()
-        Dim G As MDIParent1 = Formy.MDIParent1
-        G.Show()
-        G.TreeView1.SelectedNode = G.TreeView1.Nodes.Find("Узел17", True)(0)
-        Sobytie(G.TreeView1, "DoubleClick")
+        OtkrytIzDereva("Узел17")
         Dim F As frm_Perevod = Formy.frm_Perevod
-        Assert.Same(G, F.MdiParent)
+        Assert.Same(Formy.MDIParent1, F.MdiParent)
         ' величина, значение, единица (0 - расчетная, 1 - СИ), ожидаемый ответ (вручную)
         Dim Sluchai(,) As Object = {{0, 10D, 0, 98.1, " кН"}, {0, 98.1D, 1, 10.0, " т"},
                                     {1, 2D, 0, 19.62, " кН·м"}, {1, 19.62D, 1, 2.0, " т·м"},

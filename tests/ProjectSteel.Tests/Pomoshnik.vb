@@ -53,4 +53,61 @@ Module Pomoshnik
         Return Teksty
     End Function
 
+    ''' <summary>
+    ''' Открывает расчет (окно) из дерева главного окна, как пользователь: показывает MDIParent1,
+    ''' выбирает узел по имени Uzel (например, "Узел7" - расчет 006) и дважды щелкает по дереву.
+    ''' </summary>
+    Sub OtkrytIzDereva(ByVal Uzel As String)
+        Dim Glavnoe As MDIParent1 = Formy.MDIParent1
+        Glavnoe.Show()
+        Application.DoEvents()
+        Glavnoe.TreeView1.SelectedNode = Glavnoe.TreeView1.Nodes.Find(Uzel, True)(0)
+        Sobytie(Glavnoe.TreeView1, "DoubleClick")
+    End Sub
+
+    ''' <summary>
+    ''' Применяет к расчету сварной двутавр: щелчок по картинке сечения формы (Kartinka) открывает
+    ''' frmSechenie; в нем "Двутавр сварной" (Button2), флажок "Несимметричный" снят,
+    ''' размеры в см: высота H, ширины поясов B1 (верхнего) и B2 (нижнего), их толщины Tf1 и Tf2,
+    ''' толщина стенки Tw; затем "Заполнить таблицу" (Button_dv1) и "Применить к расчету" (Button55).
+    ''' </summary>
+    Sub SvarnoyDvutavr(ByVal Kartinka As PictureBox, ByVal H As Decimal, ByVal B1 As Decimal, ByVal B2 As Decimal,
+                       ByVal Tf1 As Decimal, ByVal Tf2 As Decimal, ByVal Tw As Decimal)
+        SDialogami(Sub() Sobytie(Kartinka, "Click"), DialogResult.Cancel,
+                   Sub(Okno)
+                       Dim S As frmSechenie = TryCast(Okno, frmSechenie)
+                       If S Is Nothing Then Return
+                       Assert.True(S.Button2.Enabled)
+                       Sobytie(S.Button2, "Click")
+                       S.CheckBox1.Checked = False
+                       S.NumericUpDown1.Value = H
+                       S.NumericUpDown2.Value = B1
+                       S.NumericUpDown3.Value = B2
+                       S.NumericUpDown4.Value = Tf1
+                       S.NumericUpDown5.Value = Tf2
+                       S.NumericUpDown6.Value = Tw
+                       Sobytie(S.Button_dv1, "Click")
+                       Assert.True(S.Button55.Enabled)
+                       Sobytie(S.Button55, "Click")
+                   End Sub)
+    End Sub
+
+    ''' <summary>
+    ''' Применяет к расчету прокатный двутавр: щелчок по картинке сечения формы (Kartinka) открывает
+    ''' frmSechenie; в нем "Двутавр прокатный" (Button1), в дереве сортамента - узел Katalog
+    ''' (сортамент), затем узел Razmer (профиль), и "Применить к расчету" (Button55). Сначала
+    ''' сортамент, чтобы выбор размера вызвал AfterSelect, даже если этот профиль уже был выбран.
+    ''' </summary>
+    Sub ProkatnyyDvutavr(ByVal Kartinka As PictureBox, ByVal Katalog As String, ByVal Razmer As String)
+        SDialogami(Sub() Sobytie(Kartinka, "Click"), DialogResult.Cancel,
+                   Sub(Okno)
+                       Dim S As frmSechenie = TryCast(Okno, frmSechenie)
+                       If S Is Nothing Then Return
+                       Sobytie(S.Button1, "Click")
+                       S.TreeView1.SelectedNode = S.TreeView1.Nodes.Find(Katalog, True)(0)
+                       S.TreeView1.SelectedNode = S.TreeView1.Nodes.Find(Razmer, True)(0)
+                       Sobytie(S.Button55, "Click")
+                   End Sub)
+    End Sub
+
 End Module

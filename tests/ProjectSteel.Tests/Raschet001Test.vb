@@ -5,24 +5,13 @@ Public Class Raschet001Test
     ''' </summary>
     <Fact>
     Sub SvarnoyDvutavr_DveSkhemy_IZapiska()
-        Dim Glavnoe As MDIParent1 = Formy.MDIParent1
-        Glavnoe.Show()
-        Glavnoe.TreeView1.SelectedNode = Glavnoe.TreeView1.Nodes.Find("Узел5", True)(0)
-        Sobytie(Glavnoe.TreeView1, "DoubleClick")
+        OtkrytIzDereva("Узел5")
         Dim F As Form1 = Formy.Form1
         Assert.True(F.Visible)
         Assert.Equal(1, NomerRascheta)
 
         ' Сварной двутавр: h = 32,8; b1 = 20; b2 = 10; tf1 = 1,2; tf2 = 1,6; tw = 1 см.
-        SDialogami(Sub() Sobytie(F.PictureBox4, "Click"), DialogResult.Cancel,
-                   Sub(Okno)
-                       Dim S As frmSechenie = DirectCast(Okno, frmSechenie)
-                       Sobytie(S.Button2, "Click")
-                       S.NumericUpDown1.Value = 32.8D : S.NumericUpDown2.Value = 20D : S.NumericUpDown3.Value = 10D
-                       S.NumericUpDown4.Value = 1.2D : S.NumericUpDown5.Value = 1.6D : S.NumericUpDown6.Value = 1D
-                       Sobytie(S.Button_dv1, "Click")
-                       Sobytie(S.Button55, "Click")
-                   End Sub)
+        SvarnoyDvutavr(F.PictureBox4, 32.8D, 20D, 10D, 1.2D, 1.6D, 1D)
         ' h0 = 32,8 - (1,2 + 1,6)/2 = 31,4
         ' Iω = h0²·tf1·tf2·b1³·b2³/12/(tf1·b1³ + tf2·b2³) = 985,96·1,2·1,6·8000·1000/12/11200 = 112681,14 см⁶
         ' It = (1,2³·20 + 1,6³·10 + 1³·(32,8 - 2,8))/3 = (34,56 + 40,96 + 30)/3 = 35,1733 → 35,173 см⁴

@@ -14,39 +14,19 @@
 ''' </summary>
 Public Class Raschet002_006Test
 
-    Private Sub Otkryt(ByVal Uzel As String)
-        Dim Glavnoe As MDIParent1 = Formy.MDIParent1
-        Glavnoe.Show()
-        Glavnoe.TreeView1.SelectedNode = Glavnoe.TreeView1.Nodes.Find(Uzel, True)(0)
-        Sobytie(Glavnoe.TreeView1, "DoubleClick")
-    End Sub
-
-    ''' <summary>Щелчок по картинке сечения формы: frmSechenie, сварной двутавр или короб, "Применить".</summary>
-    Private Sub PrimenitSechenie(ByVal Kartinka As PictureBox, ByVal Korob As Boolean)
+    ''' <summary>Щелчок по картинке сечения формы: frmSechenie, сварной короб, "Применить".</summary>
+    Private Sub SvarnoyKorob(ByVal Kartinka As PictureBox)
         SDialogami(Sub() Sobytie(Kartinka, "Click"), DialogResult.Cancel,
                    Sub(Okno)
                        Dim S As frmSechenie = TryCast(Okno, frmSechenie)
                        If S Is Nothing Then Return
-                       If Korob Then
-                           Assert.True(S.Button5.Enabled)
-                           Sobytie(S.Button5, "Click")
-                           S.NumericUpDown12.Value = 40
-                           S.NumericUpDown11.Value = 30
-                           S.NumericUpDown8.Value = 2
-                           S.NumericUpDown7.Value = 1
-                           Sobytie(S.Button_param1, "Click")
-                       Else
-                           Assert.True(S.Button2.Enabled)
-                           Sobytie(S.Button2, "Click")
-                           S.CheckBox1.Checked = False
-                           S.NumericUpDown1.Value = 100
-                           S.NumericUpDown2.Value = 30
-                           S.NumericUpDown3.Value = 30
-                           S.NumericUpDown4.Value = 2
-                           S.NumericUpDown5.Value = 2
-                           S.NumericUpDown6.Value = 1
-                           Sobytie(S.Button_dv1, "Click")
-                       End If
+                       Assert.True(S.Button5.Enabled)
+                       Sobytie(S.Button5, "Click")
+                       S.NumericUpDown12.Value = 40
+                       S.NumericUpDown11.Value = 30
+                       S.NumericUpDown8.Value = 2
+                       S.NumericUpDown7.Value = 1
+                       Sobytie(S.Button_param1, "Click")
                        Assert.True(S.Button55.Enabled)
                        Sobytie(S.Button55, "Click")
                    End Sub)
@@ -63,7 +43,7 @@ Public Class Raschet002_006Test
 
     <Fact>
     Sub Raschet002_IzForm6_SvarnoyDvutavr()
-        Otkryt("Узел7")
+        OtkrytIzDereva("Узел7")
         Dim F6 As Form6 = Formy.Form6
         Sobytie(F6.PictureBox23, "Click")
         Assert.Equal({"Перейти к указанному расчету? Текущий расчет будет свернут, к нему можно будет вернуться позднее."},
@@ -73,7 +53,7 @@ Public Class Raschet002_006Test
         Assert.False(F6.Visible)
         Assert.Equal(2, CInt(NomerRascheta))
 
-        PrimenitSechenie(F.PictureBox2, False)
+        SvarnoyDvutavr(F.PictureBox2, 100, 30, 30, 2, 2, 1)
         Assert.Equal("Расчетное сечение: сварной двутавр", F.Label10.Text)
         Assert.Equal(7237.8D, F.NDN_Wx.Value)
         Assert.Equal(4D, F.NDN_tf.Value)
@@ -106,7 +86,7 @@ Public Class Raschet002_006Test
 
     <Fact>
     Sub Raschet003_IzForm11_SvarnoyDvutavr()
-        Otkryt("Узел11")
+        OtkrytIzDereva("Узел11")
         Dim F11 As Form11 = Formy.Form11
         Assert.Equal({"Перейти к указанному расчету? Текущий расчет будет свернут, к нему можно будет вернуться позднее."},
                      SDialogami(Sub() Sobytie(F11.Button1, "Click"), DialogResult.Yes).ToArray())
@@ -114,7 +94,7 @@ Public Class Raschet002_006Test
         Assert.True(F.Visible)
         Assert.Equal(3, CInt(NomerRascheta))
 
-        PrimenitSechenie(F.PictureBox2, False)
+        SvarnoyDvutavr(F.PictureBox2, 100, 30, 30, 2, 2, 1)
         Assert.Equal("Расчетное сечение: сварной двутавр симметричный", F.Label10.Text)
         Assert.Equal(60D, F.NDN_Af.Value)
         Assert.Equal(96D, F.NDN_Aw.Value)
@@ -151,10 +131,10 @@ Public Class Raschet002_006Test
 
     <Fact>
     Sub Raschet004_SvarnoyKorob()
-        Otkryt("Узел8")
+        OtkrytIzDereva("Узел8")
         Dim F As Form4 = Formy.Form4
         Assert.True(F.Visible)
-        PrimenitSechenie(F.PictureBox2, True)
+        SvarnoyKorob(F.PictureBox2)
         Assert.Equal("Расчетное сечение: короб сварной", F.Label10.Text)
         Assert.Equal(2556.8D, F.NDN_Wx.Value)
         Assert.Equal(1609.6D, F.NDN_Wy.Value)
@@ -193,10 +173,10 @@ Public Class Raschet002_006Test
 
     <Fact>
     Sub Raschet005_SvarnoyDvutavr()
-        Otkryt("Узел6")
+        OtkrytIzDereva("Узел6")
         Dim F As Form5 = Formy.Form5
         Assert.True(F.Visible)
-        PrimenitSechenie(F.PictureBox2, False)
+        SvarnoyDvutavr(F.PictureBox2, 100, 30, 30, 2, 2, 1)
         Assert.Equal("Расчетное сечение: сварной двутавр", F.Label10.Text)
         Assert.Equal(96D, F.NDN_hw.Value)
         F.CheckBox2.Checked = False
@@ -240,10 +220,10 @@ Public Class Raschet002_006Test
 
     <Fact>
     Sub Raschet006_SvarnoyDvutavr()
-        Otkryt("Узел7")
+        OtkrytIzDereva("Узел7")
         Dim F As Form6 = Formy.Form6
         Assert.True(F.Visible)
-        PrimenitSechenie(F.PictureBox2, False)
+        SvarnoyDvutavr(F.PictureBox2, 100, 30, 30, 2, 2, 1)
         Assert.Equal("Расчетное сечение: сварной двутавр", F.Label10.Text)
         Assert.Equal(192D, F.N_It.Value)
         Assert.False(F.CheckBox1.Checked)
@@ -284,7 +264,7 @@ Public Class Raschet002_006Test
 
     <Fact>
     Sub Form6_BezZakrepleniyaISvidaNagruzki_OtkazBezRascheta()
-        Otkryt("Узел7")
+        OtkrytIzDereva("Узел7")
         Dim F As Form6 = Formy.Form6
         F.CMB_Mesto_Nagruzki.SelectedItem = "К сжатому поясу"
         ' Новый тип балки очищает список закреплений и запирает вид нагрузки.

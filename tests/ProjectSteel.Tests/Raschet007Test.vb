@@ -16,34 +16,12 @@
 ''' </summary>
 Public Class Raschet007Test
 
-    ''' <summary>Открывает Form7 из дерева главного окна (Узел15), как пользователь.</summary>
-    Private Sub OtkrytForm7()
-        Dim Glavnoe As MDIParent1 = Formy.MDIParent1
-        Glavnoe.Show()
-        Glavnoe.TreeView1.SelectedNode = Glavnoe.TreeView1.Nodes.Find("Узел15", True)(0)
-        Sobytie(Glavnoe.TreeView1, "DoubleClick")
-        Assert.True(Formy.Form7.Visible)
-    End Sub
-
     ''' <summary>Открывает Form7 из дерева (Узел15) и применяет к нему сварной двутавр через frmSechenie.</summary>
     Private Function Form7SSecheniem(ByVal Lef As Decimal) As Form7
-        OtkrytForm7()
+        OtkrytIzDereva("Узел15")
         Dim F As Form7 = Formy.Form7
-        SDialogami(Sub() Sobytie(F.PictureBox2, "Click"), DialogResult.Cancel,
-                   Sub(Okno)
-                       Dim S As frmSechenie = TryCast(Okno, frmSechenie)
-                       If S Is Nothing Then Return
-                       Sobytie(S.Button2, "Click")
-                       S.CheckBox1.Checked = False
-                       S.NumericUpDown1.Value = 50
-                       S.NumericUpDown2.Value = 20
-                       S.NumericUpDown3.Value = 20
-                       S.NumericUpDown4.Value = 1.2D
-                       S.NumericUpDown5.Value = 1.2D
-                       S.NumericUpDown6.Value = 0.8D
-                       Sobytie(S.Button_dv1, "Click")
-                       Sobytie(S.Button55, "Click")
-                   End Sub)
+        Assert.True(F.Visible)
+        SvarnoyDvutavr(F.PictureBox2, 50, 20, 20, 1.2D, 1.2D, 0.8D)
         Assert.Equal("Расчетное сечение: сварной двутавр симметричный", F.Label10.Text)
         Assert.Equal(1430.9D, F.N_Wx.Value)
         Assert.Equal(48.8D, F.N_h.Value - F.N_Tf.Value)
@@ -66,18 +44,10 @@ Public Class Raschet007Test
     ''' </summary>
     <Fact>
     Sub ProkatnyyDvutavr_ChistyyIzgib_SovpadaetSRuchnymSchetom()
-        OtkrytForm7()
+        OtkrytIzDereva("Узел15")
         Dim F As Form7 = Formy.Form7
-        SDialogami(Sub() Sobytie(F.PictureBox2, "Click"), DialogResult.Cancel,
-                   Sub(Okno)
-                       Dim S As frmSechenie = TryCast(Okno, frmSechenie)
-                       If S Is Nothing Then Return
-                       Sobytie(S.Button1, "Click")
-                       ' Сначала сортамент, чтобы выбор размера вызвал AfterSelect, даже если 20Б1 уже был выбран.
-                       S.TreeView1.SelectedNode = S.TreeView1.Nodes.Find("Узел0", True)(0)
-                       S.TreeView1.SelectedNode = S.TreeView1.Nodes.Find("Узел10", True)(0)
-                       Sobytie(S.Button55, "Click")
-                   End Sub)
+        Assert.True(F.Visible)
+        ProkatnyyDvutavr(F.PictureBox2, "Узел0", "Узел10")   ' СТО АСЧМ 20-93, 20Б1
         Assert.Equal("Расчетное сечение: прокатный двутавр 20Б1", F.Label10.Text)
         Assert.Equal(184.43D, F.N_Wx.Value)
         Assert.Equal(0.55D, F.N_Tw.Value)

@@ -29,27 +29,11 @@ Public Class Raschet008Test
     ''' исходные данные; схема ребер выбирается кнопкой "..." и списком схем.
     ''' </summary>
     Private Shared Sub Podgotovka(ByVal Shema As Integer, ByVal Mx As Decimal, ByVal Qx As Decimal, ByVal A As Decimal)
-        Dim Glavnoe As MDIParent1 = Formy.MDIParent1
-        Glavnoe.Show()
-        Application.DoEvents()
-        Glavnoe.TreeView1.SelectedNode = Glavnoe.TreeView1.Nodes.Find("Узел9", True)(0)
-        Sobytie(Glavnoe.TreeView1, "DoubleClick")
+        OtkrytIzDereva("Узел9")
         Dim F8 As Form8 = Formy.Form8
         Assert.True(F8.Visible)
 
-        SDialogami(Sub() Sobytie(F8.PictureBox2, "Click"), DialogResult.OK,
-                   Sub(Okno)
-                       Dim S As frmSechenie = TryCast(Okno, frmSechenie)
-                       If S Is Nothing Then Return
-                       Sobytie(S.Button2, "Click")
-                       S.NumericUpDown1.Value = 100
-                       S.NumericUpDown2.Value = 30
-                       S.NumericUpDown3.Value = 30
-                       S.NumericUpDown4.Value = 2
-                       S.NumericUpDown6.Value = 0.8D
-                       Sobytie(S.Button_dv1, "Click")
-                       Sobytie(S.Button55, "Click")
-                   End Sub)
+        SvarnoyDvutavr(F8.PictureBox2, 100, 30, 30, 2, 2, 0.8D)
         Assert.Equal(100D, F8.N_h.Value)
         Assert.Equal(50D, F8.N_C.Value)
         Assert.Equal(347142.4, CDbl(F8.N_Ix.Value), 0.1)

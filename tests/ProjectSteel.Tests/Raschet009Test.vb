@@ -1,11 +1,8 @@
 Public Class Raschet009Test
 
     ''' <summary>Открывает Form9 из дерева (Узел10) и применяет сварной двутавр через frmSechenie; возвращает тексты его сообщений.</summary>
-    Private Function SvarnoyDvutavr(ByVal H As Decimal, ByVal B1 As Decimal, ByVal B2 As Decimal, ByVal Tf As Decimal, ByVal Tw As Decimal) As List(Of String)
-        Dim G As MDIParent1 = Formy.MDIParent1
-        G.Show()
-        G.TreeView1.SelectedNode = G.TreeView1.Nodes.Find("Узел10", True)(0)
-        Sobytie(G.TreeView1, "DoubleClick")
+    Private Function SvarnoyDvutavrForm9(ByVal H As Decimal, ByVal B1 As Decimal, ByVal B2 As Decimal, ByVal Tf As Decimal, ByVal Tw As Decimal) As List(Of String)
+        OtkrytIzDereva("Узел10")
         Dim Soobsheniya As New List(Of String)
         SDialogami(Sub() Sobytie(Formy.Form9.PictureBox2, "Click"), DialogResult.OK,
                           Sub(S As Form)
@@ -41,7 +38,7 @@ Public Class Raschet009Test
     ''' </summary>
     <Fact>
     Sub NesimmetrichnyySvarnoyDvutavr_DaetProcentIVyvod_IOtchet()
-        SvarnoyDvutavr(60, 30, 20, 1.2D, 0.8D)
+        SvarnoyDvutavrForm9(60, 30, 20, 1.2D, 0.8D)
         Dim F As Form9 = Formy.Form9
         Assert.StartsWith("Сварной двутавр НЕсимметричный", F.Label10.Text)
         Assert.Equal(33.326D, F.N_C.Value)
@@ -79,20 +76,9 @@ Public Class Raschet009Test
     ''' </summary>
     <Fact>
     Sub ProkatnyyDvutavr_SimmetrichnayaFormula_SovpadaetSRuchnymSchetom()
-        Dim G As MDIParent1 = Formy.MDIParent1
-        G.Show()
-        G.TreeView1.SelectedNode = G.TreeView1.Nodes.Find("Узел10", True)(0)
-        Sobytie(G.TreeView1, "DoubleClick")
+        OtkrytIzDereva("Узел10")
         Dim F As Form9 = Formy.Form9
-        SDialogami(Sub() Sobytie(F.PictureBox2, "Click"), DialogResult.OK,
-                   Sub(Okno As Form)
-                       Dim S As frmSechenie = CType(Okno, frmSechenie)
-                       Sobytie(S.Button1, "Click")
-                       ' Сначала сортамент, чтобы выбор размера вызвал AfterSelect, даже если 20Б1 уже был выбран.
-                       S.TreeView1.SelectedNode = S.TreeView1.Nodes.Find("Узел0", True)(0)
-                       S.TreeView1.SelectedNode = S.TreeView1.Nodes.Find("Узел10", True)(0)
-                       Sobytie(S.Button55, "Click")
-                   End Sub)
+        ProkatnyyDvutavr(F.PictureBox2, "Узел0", "Узел10")   ' СТО АСЧМ 20-93, 20Б1
         Assert.Equal("Прокатный двутавр 20Б1", F.Label10.Text)
         Assert.Equal(10D, F.N_C.Value)
         Assert.Equal(1.1D, F.N_R.Value)
@@ -112,8 +98,8 @@ Public Class Raschet009Test
     <Fact>
     Sub RazvityyRastyanutyyPoyas_Otklonyaetsya()
         Dim F As Form9 = Formy.Form9
-        SvarnoyDvutavr(60, 30, 20, 1.2D, 0.8D)
-        Dim Okna As List(Of String) = SvarnoyDvutavr(60, 20, 30, 1.2D, 0.8D)
+        SvarnoyDvutavrForm9(60, 30, 20, 1.2D, 0.8D)
+        Dim Okna As List(Of String) = SvarnoyDvutavrForm9(60, 20, 30, 1.2D, 0.8D)
         Assert.Contains("Данным типом расчета не допускается задание сечения с наиболее развитым растянутым поясом! Измените соответствующие характеристики.", Okna)
         Assert.StartsWith("Сварной двутавр НЕсимметричный с более развитым сжатым", F.Label10.Text)
         Assert.Equal(33.326D, F.N_C.Value)

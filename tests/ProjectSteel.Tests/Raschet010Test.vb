@@ -12,26 +12,10 @@ Public Class Raschet010Test
 
     ''' <summary>Открывает Form10 из дерева и применяет к нему сварной двутавр через frmSechenie.</summary>
     Private Function Form10SSecheniem() As Form10
-        Dim Glavnoe As MDIParent1 = Formy.MDIParent1
-        Glavnoe.Show()
-        Glavnoe.TreeView1.SelectedNode = Glavnoe.TreeView1.Nodes.Find("Узел27", True)(0)
-        Sobytie(Glavnoe.TreeView1, "DoubleClick")
+        OtkrytIzDereva("Узел27")
         Dim F As Form10 = Formy.Form10
         Assert.True(F.Visible)
-        SDialogami(Sub() Sobytie(F.PictureBox2, "Click"), DialogResult.Cancel,
-                   Sub(Okno)
-                       Dim S As frmSechenie = TryCast(Okno, frmSechenie)
-                       If S Is Nothing Then Return
-                       Sobytie(S.Button2, "Click")
-                       S.NumericUpDown1.Value = 100
-                       S.NumericUpDown2.Value = 30
-                       S.NumericUpDown3.Value = 30
-                       S.NumericUpDown4.Value = 2
-                       S.NumericUpDown5.Value = 2
-                       S.NumericUpDown6.Value = 1
-                       Sobytie(S.Button_dv1, "Click")
-                       Sobytie(S.Button55, "Click")
-                   End Sub)
+        SvarnoyDvutavr(F.PictureBox2, 100, 30, 30, 2, 2, 1)
         Assert.Equal("Сварной двутавр", F.Label10.Text)
         Assert.Equal(361888D, F.N_Ix.Value)
         Assert.Equal(50D, F.N_C.Value)
@@ -109,10 +93,7 @@ Public Class Raschet010Test
     <Fact>
     Sub IzForm8_BezKlassa_OtkazIBezRascheta()
         ' Form10 открывается ссылкой Form8 (Button4 на панели переходов).
-        Dim Glavnoe As MDIParent1 = Formy.MDIParent1
-        Glavnoe.Show()
-        Glavnoe.TreeView1.SelectedNode = Glavnoe.TreeView1.Nodes.Find("Узел9", True)(0)
-        Sobytie(Glavnoe.TreeView1, "DoubleClick")
+        OtkrytIzDereva("Узел9")
         Dim F8 As Form8 = Formy.Form8
         Sobytie(F8.PictureBox23, "Click")
         SDialogami(Sub() Sobytie(F8.Button4, "Click"), DialogResult.Yes)

@@ -10,24 +10,9 @@ Public Class Raschet011Test
 
     ''' <summary>Открывает Form11 из дерева и применяет к ней сварной двутавр через frmSechenie.</summary>
     Private Function Form11SSecheniem() As Form11
-        Dim Glavnoe As MDIParent1 = Formy.MDIParent1
-        Glavnoe.Show()
-        Glavnoe.TreeView1.SelectedNode = Glavnoe.TreeView1.Nodes.Find("Узел11", True)(0)
-        Sobytie(Glavnoe.TreeView1, "DoubleClick")
+        OtkrytIzDereva("Узел11")
         Dim F As Form11 = Formy.Form11
-        SDialogami(Sub() Sobytie(F.PictureBox2, "Click"), DialogResult.OK,
-                   Sub(Okno As Form)
-                       Dim S As frmSechenie = CType(Okno, frmSechenie)
-                       Sobytie(S.Button2, "Click")
-                       S.NumericUpDown1.Value = 50
-                       S.NumericUpDown2.Value = 24
-                       S.NumericUpDown3.Value = 24
-                       S.NumericUpDown4.Value = 1
-                       S.NumericUpDown5.Value = 1
-                       S.NumericUpDown6.Value = 0.6D
-                       Sobytie(S.Button_dv1, "Click")
-                       Sobytie(S.Button55, "Click")
-                   End Sub)
+        SvarnoyDvutavr(F.PictureBox2, 50, 24, 24, 1, 1, 0.6D)
         Assert.Equal("Сварной двутавр", F.Label10.Text)
         Assert.Equal(34345.6D, F.N_Ix.Value)
         Assert.Equal(25D, F.N_C.Value)
@@ -86,20 +71,9 @@ Public Class Raschet011Test
     ''' </summary>
     <Fact>
     Sub ProkatnyyDvutavr_Klass23_RadiusVBefIHef()
-        Dim Glavnoe As MDIParent1 = Formy.MDIParent1
-        Glavnoe.Show()
-        Glavnoe.TreeView1.SelectedNode = Glavnoe.TreeView1.Nodes.Find("Узел11", True)(0)
-        Sobytie(Glavnoe.TreeView1, "DoubleClick")
+        OtkrytIzDereva("Узел11")
         Dim F As Form11 = Formy.Form11
-        SDialogami(Sub() Sobytie(F.PictureBox2, "Click"), DialogResult.OK,
-                   Sub(Okno As Form)
-                       Dim S As frmSechenie = CType(Okno, frmSechenie)
-                       Sobytie(S.Button1, "Click")
-                       ' Сначала сортамент, чтобы выбор размера вызвал AfterSelect, даже если 60Б1 уже был выбран.
-                       S.TreeView1.SelectedNode = S.TreeView1.Nodes.Find("Узел0", True)(0)
-                       S.TreeView1.SelectedNode = S.TreeView1.Nodes.Find("Узел28", True)(0)
-                       Sobytie(S.Button55, "Click")
-                   End Sub)
+        ProkatnyyDvutavr(F.PictureBox2, "Узел0", "Узел28")   ' СТО АСЧМ 20-93, 60Б1
         Assert.Equal("Прокатный двутавр 60Б1", F.Label10.Text)
         Assert.Equal(2.2D, F.N_R.Value)
         Assert.Equal(1.5D, F.N_Tf2.Value)

@@ -1,27 +1,12 @@
 Public Class SechenieTest
 
-    ''' <summary>Открывает расчет из дерева главного окна, как пользователь.</summary>
-    Private Sub OtkrytRaschet(ByVal Uzel As String)
-        Dim Glavnoe As MDIParent1 = Formy.MDIParent1
-        Glavnoe.Show()
-        Glavnoe.TreeView1.SelectedNode = Glavnoe.TreeView1.Nodes.Find(Uzel, True)(0)
-        Sobytie(Glavnoe.TreeView1, "DoubleClick")
-    End Sub
-
-    Private Sub SvarnoyDvutavr(ByVal S As frmSechenie)
-        Sobytie(S.Button2, "Click")
-        S.NumericUpDown1.Value = 40 : S.NumericUpDown2.Value = 20 : S.NumericUpDown3.Value = 20
-        S.NumericUpDown4.Value = 1.2D : S.NumericUpDown5.Value = 1.2D : S.NumericUpDown6.Value = 0.8D
-        Sobytie(S.Button_dv1, "Click")
-    End Sub
-
     Private Function Stroka(ByVal S As frmSechenie, ByVal I As Integer) As String
         Return S.ListView1.Items(I).SubItems(2).Text
     End Function
 
     <Fact>
     Sub ProkatnyyDvutavr_ZapolnyaetTablicu_IPrimenyaetsyaKForm6()
-        OtkrytRaschet("Узел7")
+        OtkrytIzDereva("Узел7")
         Dim h, b, tf, Ix, Wx, h26020, tf26020, PosleGruppy As String
         Dim Knopka, KnopkaPosleGruppy As Boolean
         SDialogami(Sub() Sobytie(Formy.Form6.PictureBox2, "Click"), DialogResult.Cancel,
@@ -61,13 +46,16 @@ Public Class SechenieTest
 
     <Fact>
     Sub ParametricheskieSecheniya_SvarnoyDvutavr_BezRascheta()
-        OtkrytRaschet("Узел7")
+        OtkrytIzDereva("Узел7")
         Dim hForm6 As Decimal = Formy.Form6.N_h.Value
         Dim Ix As String = Nothing
-        SDialogami(Sub() OtkrytRaschet("Узел14"), DialogResult.Cancel,
+        SDialogami(Sub() OtkrytIzDereva("Узел14"), DialogResult.Cancel,
                    Sub(F)
                        Dim S As frmSechenie = DirectCast(F, frmSechenie)
-                       SvarnoyDvutavr(S)
+                       Sobytie(S.Button2, "Click")
+                       S.NumericUpDown1.Value = 40 : S.NumericUpDown2.Value = 20 : S.NumericUpDown3.Value = 20
+                       S.NumericUpDown4.Value = 1.2D : S.NumericUpDown5.Value = 1.2D : S.NumericUpDown6.Value = 0.8D
+                       Sobytie(S.Button_dv1, "Click")
                        Ix = Stroka(S, 4)
                        Sobytie(S.Button55, "Click")
                    End Sub)
@@ -78,11 +66,7 @@ Public Class SechenieTest
         ' "Применить к расчету" здесь ничего не копирует.
         Assert.Equal(hForm6, Formy.Form6.N_h.Value)
         ' Потом выбор сечения в расчете работает, как прежде.
-        SDialogami(Sub() Sobytie(Formy.Form6.PictureBox2, "Click"), DialogResult.Cancel,
-                   Sub(F)
-                       SvarnoyDvutavr(DirectCast(F, frmSechenie))
-                       Sobytie(DirectCast(F, frmSechenie).Button55, "Click")
-                   End Sub)
+        SvarnoyDvutavr(Formy.Form6.PictureBox2, 40, 20, 20, 1.2D, 1.2D, 0.8D)
         Assert.Equal(40D, Formy.Form6.N_h.Value)
     End Sub
 
