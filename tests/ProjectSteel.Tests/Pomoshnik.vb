@@ -110,4 +110,16 @@ Module Pomoshnik
                    End Sub)
     End Sub
 
+    ''' <summary>
+    ''' Щелчок по кнопке "Пояснительная записка": возвращает заголовки открытых ею окон, а в Tekst -
+    ''' текст отчета frmReport.RtfRep.
+    ''' </summary>
+    Function Otchet(ByVal Knopka As Button, ByRef Tekst As String) As String()
+        Dim T As String = Nothing
+        Dim Okna As List(Of String) = SDialogami(Sub() Sobytie(Knopka, "Click"), DialogResult.OK,
+                                                 Sub(Okno) If Okno Is Formy.frmReport Then T = Formy.frmReport.RtfRep.Text)
+        Tekst = T
+        Return Okna.ToArray()
+    End Function
+
 End Module

@@ -35,9 +35,7 @@ Public Class Raschet001Test
         Assert.Equal(0.0952, CDbl(F.Label16.Text), 4)
 
         Dim Zapiska As String = Nothing
-        Dim Okna As List(Of String) = SDialogami(Sub() Sobytie(F.Button2, "Click"), DialogResult.OK,
-                                                 Sub(Okno) Zapiska = Formy.frmReport.RtfRep.Text)
-        Assert.Equal({"001. Определение бимомента в балке"}, Okna.ToArray())
+        Assert.Equal({"001. Определение бимомента в балке"}, Otchet(F.Button2, Zapiska))
         Assert.Contains(" = " & F.NumericUpDown3.Value.ToString, Zapiska)
         Assert.Contains("t = " & F.NumericUpDown4.Value.ToString, Zapiska)
         Assert.Contains("e0 = " & (4.5D).ToString, Zapiska)

@@ -32,15 +32,6 @@ Public Class Raschet002_006Test
                    End Sub)
     End Sub
 
-    ''' <summary>Button2 "Пояснительная записка": заголовки открытых окон и текст отчета.</summary>
-    Private Function Otchet(ByVal Knopka As Button, ByRef Tekst As String) As String()
-        Dim T As String = Nothing
-        Dim Okna As List(Of String) = SDialogami(Sub() Sobytie(Knopka, "Click"), DialogResult.OK,
-                                                 Sub(Okno) If Okno Is Formy.frmReport Then T = Formy.frmReport.RtfRep.Text)
-        Tekst = T
-        Return Okna.ToArray()
-    End Function
-
     <Fact>
     Sub Raschet002_IzForm6_SvarnoyDvutavr()
         OtkrytIzDereva("Узел7")

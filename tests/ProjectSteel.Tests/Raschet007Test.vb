@@ -89,9 +89,7 @@ Public Class Raschet007Test
 
         ' Пояснительная записка: исходные данные (Wx, h, Ry, E, Lef) и результат.
         Dim Tekst As String = Nothing
-        Dim Okna As List(Of String) = SDialogami(Sub() Sobytie(F.Button2, "Click"), DialogResult.OK,
-                                                 Sub(Okno) If Okno Is Formy.frmReport Then Tekst = Formy.frmReport.RtfRep.Text)
-        Assert.Equal({"007. Проверка общей устойчивости балки 2-го и 3-го классов"}, Okna.ToArray())
+        Assert.Equal({"007. Проверка общей устойчивости балки 2-го и 3-го классов"}, Otchet(F.Button2, Tekst))
         Assert.Contains(" = " & CStr(1430.9) & " ", Tekst)
         Assert.Contains("h = 50 ", Tekst)
         Assert.Contains(" = 245 ", Tekst)

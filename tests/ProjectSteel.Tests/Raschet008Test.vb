@@ -86,10 +86,8 @@ Public Class Raschet008Test
         Assert.Equal(117, F8.ProgressBar1.Value)
 
         ' Пояснительная записка: исходные данные и результат.
-        Dim Tekst As String = ""
-        Dim Okna As List(Of String) = SDialogami(Sub() Sobytie(F8.Button2, "Click"), DialogResult.OK,
-                                                 Sub(Okno) Tekst = Formy.frmReport.RtfRep.Text)
-        Assert.Contains("008. Проверка устойчивости стенки балки 1-го класса", Okna)
+        Dim Tekst As String = Nothing
+        Assert.Contains("008. Проверка устойчивости стенки балки 1-го класса", Otchet(F8.Button2, Tekst))
         Assert.Contains("= 100 ", Tekst)
         Assert.Contains("= 347142", Tekst)
         Assert.Contains("= 150 ", Tekst)

@@ -55,13 +55,11 @@ Public Class Raschet009Test
         Assert.Equal("Сечение стенки удовлетворяет условию устойчивости", F.Label66.Text)
         Assert.Equal(Color.DarkGreen, F.Label66.ForeColor)
 
-        Dim Otchet As String = Nothing
-        Dim Okna As List(Of String) = SDialogami(Sub() Sobytie(F.Button2, "Click"), DialogResult.OK,
-                                                 Sub(R As Form) Otchet = Formy.frmReport.RtfRep.Text)
-        Assert.Equal({"009. Проверка устойчивости стенки балки 2-го и 3-го классов"}, Okna)
+        Dim Zapiska As String = Nothing
+        Assert.Equal({"009. Проверка устойчивости стенки балки 2-го и 3-го классов"}, Otchet(F.Button2, Zapiska))
         For Each Chast As String In {" = 60 ", " = " & CSng(33.326).ToString() & " ", " = 63435" & (0.7).ToString().Substring(1) & " ",
                                      " = 40 ", " = 30 ", " = 240 ", (88.2).ToString() & " %"}
-            Assert.Contains(Chast, Otchet)
+            Assert.Contains(Chast, Zapiska)
         Next
     End Sub
 

@@ -59,9 +59,7 @@ Public Class Raschet010Test
 
         ' Пояснительная записка: исходные данные (h, Ix, Ry, E) и результат (a, tr1).
         Dim Tekst As String = Nothing
-        Dim Okna As List(Of String) = SDialogami(Sub() Sobytie(F.Button2, "Click"), DialogResult.OK,
-                                                 Sub(Okno) If Okno Is Formy.frmReport Then Tekst = Formy.frmReport.RtfRep.Text)
-        Assert.Equal({"010. Расчет ребер жесткости балки"}, Okna.ToArray())
+        Assert.Equal({"010. Расчет ребер жесткости балки"}, Otchet(F.Button2, Tekst))
         Assert.Contains("h = 100 ", Tekst)
         Assert.Contains(" = 361888 ", Tekst)
         Assert.Contains(" = 245 ", Tekst)

@@ -100,9 +100,7 @@ Public Class Raschet011Test
         Dim F As Form11 = Form11SSecheniem()
         F.CMB_Class.SelectedIndex = 0
         Dim Tekst As String = Nothing
-        Dim Okna As List(Of String) = SDialogami(Sub() Sobytie(F.Button2, "Click"), DialogResult.OK,
-                                                 Sub(Okno As Form) Tekst = Formy.frmReport.RtfRep.Text)
-        Assert.Equal({"011. Проверка устойчивости сжатого пояса балки"}, Okna)
+        Assert.Equal({"011. Проверка устойчивости сжатого пояса балки"}, Otchet(F.Button2, Tekst))
         Assert.Contains("h = 50 ", Tekst)
         Assert.Contains("bf1 = 24 ", Tekst)
         Assert.Contains("Ix = " & CSng(34345.6).ToString() & " ", Tekst)
