@@ -36,4 +36,35 @@ Public Class GlavnoeOknoTest
         Assert.Empty(Glavnoe.MdiChildren)
     End Sub
 
+    <Fact>
+    Sub Informaciya_PokazyvaetSoobshchenie_GlavnoeOknoOstaetsya()
+        Dim Glavnoe As MDIParent1 = Formy.MDIParent1
+        Glavnoe.Show()
+        Dim Zagolovki As New List(Of String)
+        Dim Teksty As List(Of String) = SDialogami(Sub() Sobytie(Glavnoe.РрооToolStripMenuItem, "Click"), Zagolovki:=Zagolovki)
+        Assert.Equal({"Информация"}, Zagolovki)
+        Assert.StartsWith("Уважаемые пользователи!", Teksty.Single())
+        Assert.True(Glavnoe.Visible)
+    End Sub
+
+    <Fact>
+    Sub OProgramme_PokazyvaetSvedeniyaSborki_OKZakryvaet()
+        Dim Glavnoe As MDIParent1 = Formy.MDIParent1
+        Glavnoe.Show()
+        Dim Sborka As Reflection.AssemblyName = GetType(MDIParent1).Assembly.GetName()
+        Dim Zagolovok As String = Nothing, Produkt As String = Nothing, Versiya As String = Nothing
+        Dim ZakrytoOK As Boolean
+        SDialogami(Sub() Sobytie(Glavnoe.AboutToolStripMenuItem, "Click"), DialogResult.None,
+                   Sub(F)
+                       Dim O As AboutBox1 = DirectCast(F, AboutBox1)
+                       Zagolovok = O.Text : Produkt = O.LabelProductName.Text : Versiya = O.LabelVersion.Text
+                       Sobytie(O.OKButton, "Click")
+                       ZakrytoOK = Not O.Visible
+                   End Sub)
+        Assert.Equal("О программе ProjectSteel", Zagolovok)
+        Assert.Equal("ProjectSteel", Produkt)
+        Assert.Equal("Версия " & Sborka.Version.ToString(), Versiya)
+        Assert.True(ZakrytoOK)
+    End Sub
+
 End Class

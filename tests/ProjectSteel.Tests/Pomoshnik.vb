@@ -26,9 +26,10 @@ Module Pomoshnik
     ''' Выполняет действие, закрывая каждое открытое им модальное окно с ответом Otvet
     ''' (немодальные формы, например открытые переходом между расчетами, остаются).
     ''' Возвращает тексты окон: для MsgBox - текст сообщения, для формы - ее заголовок.
-    ''' Obrabotka, если задана, получает окно до закрытия.
+    ''' Obrabotka, если задана, получает окно до закрытия; в Zagolovki, если задан, - заголовки всех окон.
     ''' </summary>
-    Function SDialogami(ByVal Deystvie As Action, Optional ByVal Otvet As DialogResult = DialogResult.OK, Optional ByVal Obrabotka As Action(Of Form) = Nothing) As List(Of String)
+    Function SDialogami(ByVal Deystvie As Action, Optional ByVal Otvet As DialogResult = DialogResult.OK, Optional ByVal Obrabotka As Action(Of Form) = Nothing,
+                        Optional ByVal Zagolovki As List(Of String) = Nothing) As List(Of String)
         Dim Teksty As New List(Of String)
         Dim Byli As New HashSet(Of Form)(Application.OpenForms.Cast(Of Form)())
         Dim T As New Timer With {.Interval = 50}
@@ -38,6 +39,7 @@ Module Pomoshnik
                                    Byli.Add(F)
                                    Dim Pole As FieldInfo = F.GetType().GetField("msgbox_text", BindingFlags.Instance Or BindingFlags.NonPublic)
                                    Teksty.Add(If(Pole IsNot Nothing, CStr(Pole.GetValue(F)), F.Text))
+                                   If Zagolovki IsNot Nothing Then Zagolovki.Add(F.Text)
                                    If Obrabotka IsNot Nothing AndAlso Pole Is Nothing Then Obrabotka(F)
                                    F.DialogResult = Otvet
                                    F.Close()
