@@ -33,7 +33,7 @@ Public Class Form2
     Private Sub ToolStripMenuItem1_Click(sender As Object, e As EventArgs) Handles ToolStripMenuItem1.Click
         Dim Derevo As TreeView = IIf(TabControl1.SelectedTab Is TabPage2, TreeView1, TreeView3)
         Dim Uzel As TreeNode = Derevo.SelectedNode
-        If Uzel Is Nothing OrElse Uzel.Parent Is Nothing Then Exit Sub
+        If Uzel Is Nothing OrElse Uzel.Parent Is Nothing OrElse Uzel.Nodes.Count > 0 Then Exit Sub
         Dim L As Double = Val(Replace(ToolStripTextBox1.Text, ",", "."))
         Dim N As Double = Val(ToolStripTextBox2.Text)
         If L <= 0 Or N <= 0 Then
@@ -45,7 +45,7 @@ Public Class Form2
         ' Дерево frmSechenie выбирает узел (и заполняет таблицу) только когда создано его окно.
         Dim Okno As IntPtr = Istochnik.Handle
         Istochnik.SelectedNode = Nothing
-        Istochnik.SelectedNode = Istochnik.Nodes(Uzel.Parent.Index).Nodes(Uzel.Index)
+        Istochnik.SelectedNode = Istochnik.Nodes.Find(Uzel.Name, True)(0)
         With frmSechenie.ListView1
             Dim H As Double = .Items(24).SubItems(2).Text
             Dim B As Double = .Items(25).SubItems(2).Text
