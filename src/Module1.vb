@@ -459,10 +459,11 @@ Module Module1
         Hr = Lr * Slope
 
         ' At the web root it adds a triangle, the rectangle under the fillet, and a square minus a
-        ' quarter disc. The same shapes built on R1 are removed at the tips.
+        ' quarter disc. The same shapes built on R1 are removed at the tips. Each stands 4 times, two at
+        ' each flange, as in Jx and Jy.
         F = B * H - (H - 2 * T) * (B - S) _
-            + Lr * Hr / 2 + R * Hr + R ^ 2 - Pi * R ^ 2 / 4 _
-            - Hr1 * Lr1 / 2 - Hr1 * R1 - R1 ^ 2 + Pi * R1 ^ 2 / 4
+            + 4 * (Lr * Hr / 2 + R * Hr + R ^ 2 - Pi * R ^ 2 / 4) _
+            - 4 * (Hr1 * Lr1 / 2 + Hr1 * R1 + R1 ^ 2 - Pi * R1 ^ 2 / 4)
 
         Jx = (B * T ^ 3 / 12 + B * T * (H / 2 - T / 2) ^ 2) * 2 + (H - 2 * T) ^ 3 * S / 12 _
             + 4 * (Lr * Hr ^ 3 / 36 + (H / 2 - T - Hr / 3) ^ 2 * Lr * Hr / 2 _
@@ -682,13 +683,14 @@ Module Module1
         Hr1 = Lr1 * Slope
         Hr = Lr * Slope
 
+        ' The fillet shapes stand twice, one outstand in each flange.
         F = (H - 2 * T) * S + 2 * T * B _
-            + Lr * Hr / 2 + R * Hr + R ^ 2 - Pi * R ^ 2 / 4 _
-            - Hr1 * Lr1 / 2 - Hr1 * R1 - R1 ^ 2 + Pi * R1 ^ 2 / 4
+            + 2 * (Lr * Hr / 2 + R * Hr + R ^ 2 - Pi * R ^ 2 / 4) _
+            - 2 * (Hr1 * Lr1 / 2 + Hr1 * R1 + R1 ^ 2 - Pi * R1 ^ 2 / 4)
 
-        ' The denominator expands term by term to exactly -4·F, with F taken from the area above.
-        ' So Z0 is the channel's first moment divided by its area, and it divides by zero only
-        ' when F is zero.
+        ' The denominator expands term by term to -4 times the area with the fillet shapes counted
+        ' once, not to -4·F. Z0 so computed matches the catalogue (16аУ 2.00 cm, 20У 2.07 cm); it
+        ' divides by zero only when that area is zero.
         Z0 = 0.6626666666666666 * (12 * B * R1 ^ 2 - 6 * R ^ 2 * Hr - 12 * R ^ 2 * S - 6 * B ^ 2 * T _
                 - 3 * H * S ^ 2 - 10 * R ^ 3 - 2 * Lr1 ^ 2 * Hr1 + 6 * T * S ^ 2 _
                 - 6 * R1 ^ 2 * Hr1 - 2 * Lr ^ 2 * Hr - 10 * R1 ^ 3 + 3 * Pi * R ^ 3 _

@@ -45,6 +45,24 @@ Public Class SechenieTest
     End Sub
 
     <Fact>
+    Sub DvutavrSUklonomPolok_PloshchadSoVsemiSkrugleniyami()
+        Dim Ploshchad As String = Nothing
+        SDialogami(Sub() OtkrytIzDereva("Узел14"), DialogResult.Cancel,
+                   Sub(F)
+                       Dim S As frmSechenie = DirectCast(F, frmSechenie)
+                       Sobytie(S.Button1, "Click")
+                       S.TreeView1.SelectedNode = S.TreeView1.Nodes.Find("Узел121", True)(0)
+                       Ploshchad = Stroka(S, 2)
+                   End Sub)
+        ' Двутавр 20 ГОСТ 8239-89: h 20, b 10, t 0.84, s 0.52, R 0.95, r 0.4, уклон 0.09 (см).
+        ' b h - (h - 2t)(b - s) = 200 - 18.32 · 9.48 = 26.3264; на четверти полки (b - s)/4 = 2.37:
+        ' у стенки Lr = 2.37 - 0.95 = 1.42, Hr = 0.1278: Lr Hr/2 + R Hr + R²(1 - π/4) = 0.405826;
+        ' у края Lr1 = 2.37 - 0.4 = 1.97, Hr1 = 0.1773: Lr1 Hr1/2 + r Hr1 + r²(1 - π/4) = 0.279897;
+        ' каждая стоит 4 раза (по две у каждой полки): F = 26.3264 + 4 · 0.125929 = 26.83 см² (сортамент 26.8).
+        Assert.Equal(26.83, CDbl(Ploshchad), 2)
+    End Sub
+
+    <Fact>
     Sub ParametricheskieSecheniya_SvarnoyDvutavr_BezRascheta()
         OtkrytIzDereva("Узел7")
         Dim hForm6 As Decimal = Formy.Form6.N_h.Value
