@@ -21,7 +21,7 @@ Public Class Form11
 
 #Region "Обработчики нажатий основных кнопок"
     Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
-        Dim ASK_Perehod As MsgBoxResult = MsgBox("Перейти к указанному расчету? Текущий расчет будет свернут, к нему можно будет вернуться позднее.", MsgBoxStyle.Question + MsgBoxStyle.YesNo Or MsgBoxStyle.Critical, "Переход к расчету")
+        Dim ASK_Perehod As MsgBoxResult = MsgBox("Перейти к указанному расчету? Текущий расчет будет свернут, к нему можно будет вернуться позднее.", MsgBoxStyle.Question + MsgBoxStyle.YesNo, "Переход к расчету")
         ' Only Yes moves on. Any other answer leaves this form as it is.
         If ASK_Perehod = vbYes Then
             ' Hiding rather than closing keeps the entered values for a later return.
@@ -35,7 +35,7 @@ Public Class Form11
     End Sub
 
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
-        Dim ASK_Perehod As MsgBoxResult = MsgBox("Перейти к указанному расчету? Текущий расчет будет свернут, к нему можно будет вернуться позднее.", MsgBoxStyle.Question + MsgBoxStyle.YesNo Or MsgBoxStyle.Critical, "Переход к расчету")
+        Dim ASK_Perehod As MsgBoxResult = MsgBox("Перейти к указанному расчету? Текущий расчет будет свернут, к нему можно будет вернуться позднее.", MsgBoxStyle.Question + MsgBoxStyle.YesNo, "Переход к расчету")
         If ASK_Perehod = vbYes Then
             Me.Hide() 'Делаем текущую форму невидимой, т.к. к ней можно будет вернуться с помощью списка форм
             NomerRascheta = 3
@@ -45,7 +45,7 @@ Public Class Form11
     End Sub
 
     Private Sub Button4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button4.Click
-        Dim ASK_Perehod As MsgBoxResult = MsgBox("Перейти к указанному расчету? Текущий расчет будет свернут, к нему можно будет вернуться позднее.", MsgBoxStyle.Question + MsgBoxStyle.YesNo Or MsgBoxStyle.Critical, "Переход к расчету")
+        Dim ASK_Perehod As MsgBoxResult = MsgBox("Перейти к указанному расчету? Текущий расчет будет свернут, к нему можно будет вернуться позднее.", MsgBoxStyle.Question + MsgBoxStyle.YesNo, "Переход к расчету")
         If ASK_Perehod = vbYes Then
             Me.Hide() 'Делаем текущую форму невидимой, т.к. к ней можно будет вернуться с помощью списка форм
             NomerRascheta = 8
