@@ -268,6 +268,7 @@ Partial Public Class Form4
             .Text = "Метод определения расчетного изгибающего момента с учетом " + _
             "частичного перераспределения моментов в многопролетной балке"
             .ShowDialog()
+            .Dispose()
         End With
     End Sub
     Private Sub Label12_MouseEnter(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label12.MouseEnter
