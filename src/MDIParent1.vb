@@ -388,7 +388,7 @@ Public Class MDIParent1
         Catch
             If File.Exists(Application.StartupPath & "\CVersion.inf") = True Then File.Delete(Application.StartupPath & "\CVersion.inf")
             If File.Exists(Application.StartupPath & "\Updater.exe") = True Then File.Delete(Application.StartupPath & "\Updater.exe")
-            If Directory.Exists(Application.StartupPath & "\Backup") = True Then Directory.Delete(Application.StartupPath & "\Backup")
+            If Directory.Exists(Application.StartupPath & "\Backup") = True Then Directory.Delete(Application.StartupPath & "\Backup", True)
             MsgBox("Ошибка при обновлении. Убедитесь, что файрвол отключен, и повторите попытку." & vbNewLine _
                    & "Убедитесь, что исполняемый файл программы не переименовывался, и имеет имя ProjectSteel.exe", vbCritical, "Ошибка")
         End Try
