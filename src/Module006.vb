@@ -299,9 +299,9 @@ Module Module006
         ' E/Ry is a pure number and equals the MPa ratio, e.g. 206000 / 245 ≈ 840.8. With N =
         ' 104.3 t and φ = 0.857: 7.15e-6 · (2330 − 840.8) · 104.3 / 0.857 ≈ 1.30 t.
         Qfic = (0.00000715) * (2330 - (E / Ry)) * N / φ
-        ' φ cancels here, so Qfic_L = 3 · 7.15e-6 · (2330 − E/Ry) · N. With the figures above this
-        ' is about 3.33, which the report labels t/m.
-        Qfic_L = 3 * (Qfic * φ) / 1
+        ' φ cancels here, so Qfic_L = 3 · 7.15e-6 · (2330 − E/Ry) · N / Lef. With the figures above
+        ' the numerator is about 3.33 t, and dividing by Lef in m gives the t/m the report labels.
+        Qfic_L = 3 * (Qfic * φ) / Lef
 
     End Sub
 
