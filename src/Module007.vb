@@ -522,9 +522,9 @@ Module Module007
                 TXTCRLF()
                 T_TEXT("Значение коэффициента ") : T_TEXT("φ", FontStyle.Italic, , 12) : T_TEXT(" не должно превышать величины ") : T_TEXT("7,6/λ", FontStyle.Italic, , 12) : T_UP("2", 10, FontStyle.Italic, 6) : T_TEXT(" = " & OKRUGLENIE(7.6 / λ ^ 2), FontStyle.Italic, , 12)
                 TXTCRLF()
-                ' φ here is the value already capped in R_007, so the first branch prints the raw
-                ' value and then the cap.
-                If φ > 7.6 / λ ^ 2 Then
+                ' φ here is the value already capped in R_007, so the test uses the raw value that
+                ' the first branch prints before the cap.
+                If 0.5 * (δδ - Math.Sqrt(δδ ^ 2 - 39.48 * λ ^ 2)) / λ ^ 2 > 7.6 / λ ^ 2 Then
                     T_TEXT("φ = " & OKRUGLENIE(0.5 * (δδ - Math.Sqrt(δδ ^ 2 - 39.48 * λ ^ 2)) / λ ^ 2) & " > " & OKRUGLENIE(7.6 / λ ^ 2), FontStyle.Italic, , 12) : T_TEXT(", поэтому принимаем ") : T_TEXT("φ = " & OKRUGLENIE(φ), FontStyle.Italic, , 12)
                     TXTCRLF()
                 Else
