@@ -89,7 +89,7 @@ Module Module009
             If XI_X = "Сварной двутавр НЕ" Then
                 σ = Mx * 100 / (γc * (σ1 * Af1 * H1 + σ2 * Af2 * (Hw - H1) + 4 * H1 ^ 2 * Ryw * FNC_A(λw, τ / Rsw) * Tw + Hw * Tw / 2 * (Hw - 2 * H1) * Math.Sqrt(Ryw ^ 2 - 3 * τ ^ 2)))
             Else
-                σ = Mx * 100 / (Ryf * γc * H_ef ^ 2 * Tw * (r * Af1 / Aw + FNC_A(λw, τ / Rsw)))
+                σ = Mx * 100 / (Ryw * γc * H_ef ^ 2 * Tw * (r * Af1 / Aw + FNC_A(λw, τ / Rsw)))
             End If
 
 
@@ -750,8 +750,8 @@ Module Module009
                 Next
             End If
 
-        Else                                            'ВЕТВЬ 5i6 и TT<=0.1
-            If TT <= 0.1 Then
+        Else                                            'ВЕТВЬ 5i6
+            If TT <= 0 Then
                 FNC_A = L_Interp(AA, 5, 5.5, AR0(6), AR0(7))
             ElseIf TT >= 0.9 Then
                 FNC_A = L_Interp(AA, 5, 5.5, AR5(6), AR5(7))
