@@ -15,6 +15,7 @@ Module Module010
     ''' Kept at module level so the report can print the thickness the search stopped at.
     ''' </summary>
     Private iii As Single
+    Private IsUgolokNaiden As Boolean
     ''' <summary>
     ''' Five notes, index 0 to 4, written by R_010 and printed again by the report.
     ''' </summary>
@@ -161,11 +162,13 @@ Module Module010
             Tpr20 = Tpr2_tabl   '   см
 
             '   2   Выполним расчет толщин одиночного уголка в качестве ребра жесткости
+            IsUgolokNaiden = False
             For iii = 0.2 To 10 Step 0.1
                 ' The right side uses the two-sided results Br20 and Tr20. The width method chosen
                 ' by RadioButton1 therefore flows straight into the angle thickness, which is what
                 ' the fifth note in STR_Vnimanie describes.
                 If iii * (s ^ 3 + s * iii ^ 2 - iii ^ 3) / 3 >= (Tr20 * (Br20 * 2 + Tw) ^ 3 - Tr20 * Tw ^ 3) / 12 Then ' см4
+                    IsUgolokNaiden = True
                     Exit For
                 End If
             Next
@@ -255,7 +258,7 @@ Module Module010
             End If
             ' iii is always computed but is shown only when the angle option is ticked.
             If .CHK_Ugolok.Checked = True Then
-                .ListView1.Items(9).SubItems(2).Text = CStr(Math.Round(iii, 1))
+                .ListView1.Items(9).SubItems(2).Text = IIf(IsUgolokNaiden = True, CStr(Math.Round(iii, 1)), "> 10")
             Else
                 .ListView1.Items(9).SubItems(2).Text = "-"
             End If
@@ -614,7 +617,7 @@ Module Module010
                     If λw >= 3.2 Then
                         T_TEXT("λ", FontStyle.Italic, HorizontalAlignment.Left, 12, False, 0, 0)
                         T_SUB("b", 10, FontStyle.Italic, -4)
-                        T_TEXT(" = " & OKRUGLENIE(λb) & " > λ", FontStyle.Italic, HorizontalAlignment.Left, 12, False, 0, 0)
+                        T_TEXT(" = " & OKRUGLENIE(λb) & IIf(λb <= λub, " ≤ λ", " > λ"), FontStyle.Italic, HorizontalAlignment.Left, 12, False, 0, 0)
                         T_SUB("ub", 10, FontStyle.Italic, -4)
                         T_TEXT(", ", FontStyle.Regular, HorizontalAlignment.Left, 11, False, 0, 0)
                         T_TEXT("λ", FontStyle.Italic, HorizontalAlignment.Left, 12, False, 0, 0)
@@ -628,7 +631,7 @@ Module Module010
                     Else
                         T_TEXT("λ", FontStyle.Italic, HorizontalAlignment.Left, 12, False, 0, 0)
                         T_SUB("b", 10, FontStyle.Italic, -4)
-                        T_TEXT(" = " & OKRUGLENIE(λb) & " > λ", FontStyle.Italic, HorizontalAlignment.Left, 12, False, 0, 0)
+                        T_TEXT(" = " & OKRUGLENIE(λb) & IIf(λb <= λub, " ≤ λ", " > λ"), FontStyle.Italic, HorizontalAlignment.Left, 12, False, 0, 0)
                         T_SUB("ub", 10, FontStyle.Italic, -4)
                         T_TEXT(", ", FontStyle.Regular, HorizontalAlignment.Left, 11, False, 0, 0)
                         T_TEXT("λ", FontStyle.Italic, HorizontalAlignment.Left, 12, False, 0, 0)
@@ -808,7 +811,7 @@ Module Module010
                 TXTCRLF()
                 T_TEXT("T", FontStyle.Italic, HorizontalAlignment.Left, 12, False, 0, 0)
                 T_SUB("y", 10, FontStyle.Italic, -4)
-                T_TEXT(" = " & OKRUGLENIE(iii) & " см", FontStyle.Italic, HorizontalAlignment.Left, 12, False, 0, 0)
+                T_TEXT(" = " & IIf(IsUgolokNaiden = True, OKRUGLENIE(iii) & " см", "не подобрана в пределах до 10 см"), FontStyle.Italic, HorizontalAlignment.Left, 12, False, 0, 0)
                 TXTCRLF()
                 T_TEXTCOLOR("________________________________________________________", Color.Black, FontStyle.Regular, HorizontalAlignment.Center, 11, False, 0)
                 TXTCRLF()
