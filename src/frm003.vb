@@ -101,7 +101,9 @@ Partial Public Class frm003
             .Text =
                 "Метод определения расчетного изгибающего момента с " & "учетом частичного перераспределения моментов в многопролетной балке"
             .ShowDialog()
+            .Dispose()
         End With
+        img.Dispose()
     End Sub
 
     ''' <summary>
