@@ -1370,9 +1370,9 @@ Module Module006
 
             TXTCRLF()
 
-            ' The comparison uses the already-clamped φ. For λ > 4.4, φ equals 7.6/λ² when
-            ' clamped, so the strict test then fails and the second branch is printed.
-            If φ > 7.6 / (λ ^ 2) Then
+            ' φ is already capped in R_006, so the test uses the raw value that the first branch
+            ' prints before the cap.
+            If 0.5 * (δ - Math.Sqrt(δ ^ 2 - 39.48 * λ ^ 2)) / λ ^ 2 > 7.6 / (λ ^ 2) Then
 
                 T_TEXT("φ = " & CStr(OKRUGLENIE(0.5 * (δ - Math.Sqrt(δ ^ 2 - 39.48 * λ ^ 2)) / λ ^ 2)) & " > " _
                 & CStr(OKRUGLENIE(7.6 / (λ ^ 2))), FontStyle.Italic, HorizontalAlignment.Left, 12, False, 0, 0)
