@@ -94,7 +94,7 @@ Partial Public Class Form3
 
     ' Переход к расчету бимомента
     Private Sub PictureBox24_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox24.Click
-        If MsgBox("Перейти к расчету бимомента? Текущий расчет будет свернут, к нему можно будет вернуться позднее.", MsgBoxStyle.YesNo + MsgBoxStyle.Critical + MsgBoxStyle.Question, "Переход к расчету") = vbYes Then
+        If MsgBox("Перейти к расчету бимомента? Текущий расчет будет свернут, к нему можно будет вернуться позднее.", MsgBoxStyle.YesNo + MsgBoxStyle.Question, "Переход к расчету") = vbYes Then
             ' Hide rather than Close keeps this form and its entered values alive, so the user can
             ' return to this calculation as the prompt says.
             Me.Hide()

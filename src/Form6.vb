@@ -323,7 +323,7 @@ Partial Public Class Form6
         ' Critical (16) Or Question (32) gives 48, the value of MsgBoxStyle.Exclamation. The box
         ' therefore shows the exclamation icon. Only a Yes answer switches forms; No leaves this
         ' form untouched.
-        If MsgBox(sr, MsgBoxStyle.YesNo Or MsgBoxStyle.Critical Or MsgBoxStyle.Question, "Переход к расчету") = MsgBoxResult.Yes Then
+        If MsgBox(sr, MsgBoxStyle.YesNo Or MsgBoxStyle.Question, "Переход к расчету") = MsgBoxResult.Yes Then
             Me.Hide()
             NomerRascheta = 1
             Form1.MdiParent = MDIParent1
@@ -473,7 +473,7 @@ Partial Public Class Form6
     Private Sub Button1_Click(ByVal sender As Object, ByVal e As EventArgs) Handles Button1.Click
         Dim sr As String = "Перейти к указанному расчету? Текущий расчет будет свернут, к нему можно будет вернуться позднее."
 
-        If MsgBox(sr, MsgBoxStyle.YesNo Or MsgBoxStyle.Critical Or MsgBoxStyle.Question, "Переход к расчету") = MsgBoxResult.Yes Then
+        If MsgBox(sr, MsgBoxStyle.YesNo Or MsgBoxStyle.Question, "Переход к расчету") = MsgBoxResult.Yes Then
             Me.Hide()
             NomerRascheta = 2
             Form3.MdiParent = MDIParent1

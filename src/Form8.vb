@@ -302,7 +302,7 @@ Partial Public Class Form8
     End Sub
 
     Private Sub Button3_Click(sender As System.Object, e As System.EventArgs) Handles Button3.Click
-        If MsgBox("Перейти к указанному расчету? Текущий расчет будет свернут, к нему можно будет вернуться позднее.", MsgBoxStyle.Question + MsgBoxStyle.YesNo + MsgBoxStyle.Critical, "Переход к расчету") = MsgBoxResult.Yes Then
+        If MsgBox("Перейти к указанному расчету? Текущий расчет будет свернут, к нему можно будет вернуться позднее.", MsgBoxStyle.Question + MsgBoxStyle.YesNo, "Переход к расчету") = MsgBoxResult.Yes Then
             ' Hide rather than Close keeps this form and its entered values alive, so the user can
             ' come back to this calculation, as the prompt says.
             Me.Hide()
@@ -341,7 +341,7 @@ Partial Public Class Form8
     End Sub
 
     Private Sub Button4_Click(sender As System.Object, e As System.EventArgs) Handles Button4.Click
-        If MsgBox("Перейти к указанному расчету? Текущий расчет будет свернут, к нему можно будет вернуться позднее.", MsgBoxStyle.Question + MsgBoxStyle.YesNo + MsgBoxStyle.Critical, "Переход к расчету") = MsgBoxResult.Yes Then
+        If MsgBox("Перейти к указанному расчету? Текущий расчет будет свернут, к нему можно будет вернуться позднее.", MsgBoxStyle.Question + MsgBoxStyle.YesNo, "Переход к расчету") = MsgBoxResult.Yes Then
             ' As in Button3_Click, this form is only hidden, so its inputs survive the switch to
             ' the other calculation.
             Me.Hide()
