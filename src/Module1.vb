@@ -1243,6 +1243,7 @@ Module Module1
             .BackgroundImage = TmpImg
             .Text = Text_Of_Form
             .ShowDialog()
+            .Dispose()
         End With
     End Sub
 
