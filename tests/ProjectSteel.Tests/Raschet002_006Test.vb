@@ -251,6 +251,16 @@ Public Class Raschet002_006Test
         Assert.Contains(" = 192 ", Tekst)
         Assert.Contains(" = 206000 ", Tekst)
         Assert.Contains(CStr(14.2) & " %", Tekst)
+        ' N = (30·2 + 0,25·96·1)·2,44648 = 205,5046 т; 3·Qfic·φ = 3·7,15e-6·(2330 - 858,333)·205,5046 = 6,4872 т;
+        ' qfic = 6,4872/Lef = 0,6487 т/м.
+        Assert.Contains(" = " & CStr(0.6487) & " ", Tekst)
+
+        ' Lef = 12: λ = 1200/8,66025·0,034133 = 4,72958 > 4,4; φ = 0,3497 больше 7,6/λ² = 0,3398, принят 0,3398;
+        ' qfic = 6,4872/12 = 0,5406 т/м.
+        F.N_Lef.Value = 12
+        Assert.Equal({"006. Проверка общей устойчивости балки 1-го класса (симметричное сечение)"}, Otchet(F.Button2, Tekst))
+        Assert.Contains(CStr(0.3497) & " > " & CStr(0.3398), Tekst)
+        Assert.Contains(" = " & CStr(0.5406) & " ", Tekst)
     End Sub
 
     <Fact>

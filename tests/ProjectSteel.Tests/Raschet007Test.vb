@@ -97,6 +97,9 @@ Public Class Raschet007Test
         Assert.Contains(" = " & CStr(1.5) & " ", Tekst)
         Assert.Contains(" = " & CStr(0.2586), Tekst)
         Assert.Contains(CStr(78.3) & " %", Tekst)
+        ' N = (24 + 0,25·47,6·0,8)·2,49745 = 83,7146 т; 3·Qfic·φ = 3·7,15e-6·(2330 - 840,816)·83,7146 = 2,6741 т;
+        ' qfic = 2,6741/1,5 = 1,7827 т/м.
+        Assert.Contains(" = " & CStr(1.7827) & " ", Tekst)
     End Sub
 
     <Fact>

@@ -66,6 +66,20 @@ Public Class Raschet010Test
         Assert.Contains(" = 206000 ", Tekst)
         Assert.Contains(" = 192 ", Tekst)
         Assert.Contains(" = " & CStr(1.6875) & " ", Tekst)
+        ' 2-й класс: λb = 600/30·0,034487 = 0,6897, λub = (0,35 + 0,048 + 30/98·(0,76 - 0,3))·√(2,4975/1,3817) = 0,7244.
+        ' λb ≤ λub: записка не пишет "λb = 0,6897 > λub" (знак ≤ под Mono искажается при чтении RTF, его не ищем).
+        Assert.Contains(" = " & CStr(0.6897) & " ", Tekst)
+        Assert.DoesNotContain(" = " & CStr(0.6897) & " > ", Tekst)
+
+        ' Одиночный уголок: Jr = tr2·(2·br2 + tw)³/12 - tr2·tw³/12 = 1,8136·(12,4³ - 1)/12 = 287,99 см4;
+        ' t·(s³ + s·t² - t³)/3 при s = 9 достигает его при t = 1,2 см, при s = 5 - не больше 208 при t до 10 см.
+        F.CHK_Ugolok.Checked = True
+        F.N_S.Value = 9
+        Assert.Empty(SDialogami(Sub() Sobytie(F.Button5, "Click")))
+        Assert.Equal(CStr(1.2), Znachenie(F, 9))
+        F.N_S.Value = 5
+        Assert.Empty(SDialogami(Sub() Sobytie(F.Button5, "Click")))
+        Assert.Equal("> 10", Znachenie(F, 9))
     End Sub
 
     <Fact>

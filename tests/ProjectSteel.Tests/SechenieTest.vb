@@ -63,6 +63,22 @@ Public Class SechenieTest
     End Sub
 
     <Fact>
+    Sub ShvellerSUklonomPolok_JySTreugolnikomUStenki()
+        Dim Jy As String = Nothing
+        SDialogami(Sub() OtkrytIzDereva("Узел14"), DialogResult.Cancel,
+                   Sub(F)
+                       Dim S As frmSechenie = DirectCast(F, frmSechenie)
+                       Sobytie(S.Button3, "Click")
+                       S.TreeView2.SelectedNode = S.TreeView2.Nodes.Find("Узел37", True)(0)
+                       Jy = Stroka(S, 5)
+                   End Sub)
+        ' Швеллер 30У ГОСТ 8240-97: h 30, b 10, t 1.1, s 0.65, R 1.2, r 0.5, уклон 0.1 (см); z0 = 2.5143.
+        ' Треугольник у стенки: Lr = (10 - 0.65)/2 - 1.2 = 3.475, Hr = 0.3475, его центр в s + R + Lr/3 = 3.0083;
+        ' без слагаемого Lr·Hr/2·(z0 - 3.0083)² (2 · 0.604 · 0.244 = 0.295) Jy = 326.42, с ним 326.72 (сортамент 327).
+        Assert.Equal(326.72, CDbl(Jy), 2)
+    End Sub
+
+    <Fact>
     Sub ParametricheskieSecheniya_SvarnoyDvutavr_BezRascheta()
         OtkrytIzDereva("Узел7")
         Dim hForm6 As Decimal = Formy.Form6.N_h.Value
