@@ -14,7 +14,7 @@ Module Module010
     ''' <summary>
     ''' Kept at module level so the report can print the thickness the search stopped at.
     ''' </summary>
-    Private iii As Single
+    Private T_Ugolka As Single
     Private IsUgolokNaiden As Boolean
     ''' <summary>
     ''' Five notes, index 0 to 4, written by R_010 and printed again by the report.
@@ -163,11 +163,11 @@ Module Module010
 
             '   2   Выполним расчет толщин одиночного уголка в качестве ребра жесткости
             IsUgolokNaiden = False
-            For iii = 0.2 To 10 Step 0.1
+            For T_Ugolka = 0.2 To 10 Step 0.1
                 ' The right side uses the two-sided results Br20 and Tr20. The width method chosen
                 ' by RadioButton1 therefore flows straight into the angle thickness, which is what
                 ' the fifth note in STR_Vnimanie describes.
-                If iii * (s ^ 3 + s * iii ^ 2 - iii ^ 3) / 3 >= (Tr20 * (Br20 * 2 + Tw) ^ 3 - Tr20 * Tw ^ 3) / 12 Then ' см4
+                If T_Ugolka * (s ^ 3 + s * T_Ugolka ^ 2 - T_Ugolka ^ 3) / 3 >= (Tr20 * (Br20 * 2 + Tw) ^ 3 - Tr20 * Tw ^ 3) / 12 Then ' см4
                     IsUgolokNaiden = True
                     Exit For
                 End If
@@ -256,9 +256,9 @@ Module Module010
                     End If
                 End If
             End If
-            ' iii is always computed but is shown only when the angle option is ticked.
+            ' T_Ugolka is always computed but is shown only when the angle option is ticked.
             If .CHK_Ugolok.Checked = True Then
-                .ListView1.Items(9).SubItems(2).Text = IIf(IsUgolokNaiden = True, CStr(Math.Round(iii, 1)), "> 10")
+                .ListView1.Items(9).SubItems(2).Text = IIf(IsUgolokNaiden = True, CStr(Math.Round(T_Ugolka, 1)), "> 10")
             Else
                 .ListView1.Items(9).SubItems(2).Text = "-"
             End If
@@ -811,7 +811,7 @@ Module Module010
                 TXTCRLF()
                 T_TEXT("T", FontStyle.Italic, HorizontalAlignment.Left, 12, False, 0, 0)
                 T_SUB("y", 10, FontStyle.Italic, -4)
-                T_TEXT(" = " & IIf(IsUgolokNaiden = True, OKRUGLENIE(iii) & " см", "не подобрана в пределах до 10 см"), FontStyle.Italic, HorizontalAlignment.Left, 12, False, 0, 0)
+                T_TEXT(" = " & IIf(IsUgolokNaiden = True, OKRUGLENIE(T_Ugolka) & " см", "не подобрана в пределах до 10 см"), FontStyle.Italic, HorizontalAlignment.Left, 12, False, 0, 0)
                 TXTCRLF()
                 T_TEXTCOLOR("________________________________________________________", Color.Black, FontStyle.Regular, HorizontalAlignment.Center, 11, False, 0)
                 TXTCRLF()
