@@ -212,7 +212,7 @@ Module Module007
         ' λ < 0.6 and then discarded. With E = 206000 MPa and Ry = 245 MPa, E/Ry ≈ 840.8, so Qfic
         ' ≈ 0.01065·N/φ.
         Qfic = 0.00000715 * (2330 - E / Ry) * N / φ
-        ' Multiplying by φ cancels the division in Qfic, so Qfic_L = 3·7.15e-6·(2330 − E/Ry)·N/Lef
+        ' Multiplying by φ cancels the division in Qfic, so Qfic_L = 3·7.15e-6·(2330 − E/Ry)·N/Lef and
         ' does not depend on φ. With Lef in m it is the т/м that the report labels.
         Qfic_L = 3 * (Qfic * φ) / Lef
 
