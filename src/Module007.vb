@@ -122,18 +122,19 @@ Module Module007
                         cx = 1.12
                     End If
                 ' Case Else is reached only by type 3, since types 1, 2 and 4 are handled above.
-                ' Its table is keyed on Aw / (2·Af) instead of Af / Aw.
+                ' Its table is keyed on Aw / (2·Af) instead of Af / Aw: the type 1 values read from
+                ' the web side (Aw / (2·Af) = 2 is Af / Aw = 0.25, 1.19; a web alone gives 1.4).
                 Case Else
                     If Aw / (2 * Af) < 0.5 Then
                         cx = L_Interp(Aw / (2 * Af), 0, 0.5, 1.05, 1.07)
                     ElseIf Aw / (2 * Af) >= 0.5 And Aw / (2 * Af) < 1 Then
                         cx = L_Interp(Aw / (2 * Af), 0.5, 1, 1.07, 1.12)
                     ElseIf Aw / (2 * Af) >= 1 And Aw / (2 * Af) < 2 Then
-                        cx = L_Interp(Aw / (2 * Af), 1, 2, 1.12, 13.19)
+                        cx = L_Interp(Aw / (2 * Af), 1, 2, 1.12, 1.19)
                     ElseIf Aw / (2 * Af) >= 2 And Aw / (2 * Af) < 6 Then
-                        cx = L_Interp(Aw / (2 * Af), 2, 6, 13.19, 500)
+                        cx = L_Interp(Aw / (2 * Af), 2, 6, 1.19, 1.4)
                     Else
-                        cx = 500
+                        cx = 1.4
                     End If
             End Select
 

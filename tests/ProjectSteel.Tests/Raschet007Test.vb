@@ -75,6 +75,48 @@ Public Class Raschet007Test
         Assert.Equal("", F.Label52.Text)
     End Sub
 
+    ''' <summary>
+    ''' Прокатный швеллер 30Л (ГОСТ 8240-97) из дерева frmSechenie: h = 30, bf = 6,5, tf = 0,78, tw = 0,48 см.
+    ''' Тип 3 - таблица cx по Aw/(2Af): Af = 5,07, Aw = 28,44·0,48 = 13,6512, Aw/(2Af) = 1,34627 (между 1 и 2),
+    ''' Mx = 5 т·м, Qx = 15 т, Ry = 245 МПа, γc = γf = δ2 = 1, Lef = 1,5 м.
+    ''' </summary>
+    <Fact>
+    Sub ProkatnyyShveller_CxPoOtnosheniyuStenkiKPolkam()
+        OtkrytIzDereva("Узел15")
+        Dim F As Form7 = Formy.Form7
+        SDialogami(Sub() Sobytie(F.PictureBox2, "Click"), DialogResult.Cancel,
+                   Sub(Okno)
+                       Dim S As frmSechenie = TryCast(Okno, frmSechenie)
+                       If S Is Nothing Then Return
+                       Sobytie(S.Button3, "Click")
+                       S.TreeView2.SelectedNode = S.TreeView2.Nodes.Find("Узел68", True)(0)
+                       S.TreeView2.SelectedNode = S.TreeView2.Nodes.Find("Узел77", True)(0)
+                       Sobytie(S.Button55, "Click")
+                   End Sub)
+        Assert.Equal("Расчетное сечение: прокатный швеллер 30Л", F.Label10.Text)
+        F.CheckBox1.Checked = False
+        F.CheckBox2.Checked = False
+        F.N_Mx.Value = 5
+        F.N_Qx.Value = 15
+        F.N_Ry.Value = 245
+        F.N_E.Value = 206000
+        F.N_Yc.Value = 1
+        F.N_Yf.Value = 1
+        F.N_δ2.Value = 1
+        F.N_Lef.Value = 1.5D
+        Assert.Empty(SDialogami(Sub() Sobytie(F.Button5, "Click")))
+
+        ' Wx = 212,43 (frmSechenie); Qx/Aw/Rs = 15/13,6512/1,44852 = 0,75857, Af/Aw = 0,37139:
+        ' β = 1 - 0,2/0,62139·0,75857^4 = 0,89343; cx = 1,12 + 0,34627·(1,19 - 1,12) = 1,14424 (< 1,15γf);
+        ' c1x: (4) 500/212,43/2,49745 = 0,94244, (5) β·cx = 1,02230; δ = 1 - 0,6·0,02230/0,14424 = 0,90724;
+        ' λub = (0,35 + 0,0032·15 + 6,5/29,22·(0,76 - 0,3))·√(2,49745/(500/212,43)) = 0,51538;
+        ' λb = 1,5·100/6,5·0,034487 = 0,79585; λb/(δ·λub) = 170,2 %.
+        Assert.Equal(CStr(170.2) & " %", F.Label57.Text)
+        Dim Tekst As String = Nothing
+        Otchet(F.Button2, Tekst)
+        Assert.Contains("x = " & CStr(1.1442), Tekst)
+    End Sub
+
     <Fact>
     Sub SvarnoyDvutavr_UstoychivostObespechena_IOtchet()
         Dim F As Form7 = Form7SSecheniem(1.5D)
