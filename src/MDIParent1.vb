@@ -347,8 +347,8 @@ Public Class MDIParent1
                     .Item(schema & "smtpserver") = "smtp.mail.ru"
                     .Item(schema & "smtpauthenticate") = 1
                     .Item(schema & "smtpserverport") = 465
-                    .Item(schema & "sendusername") = "updates@mail.example"
-                    .Item(schema & "sendpassword") = "<SMTP_PASSWORD>"
+                    .Item(schema & "sendusername") = My.Settings.Pochta_Polzovatel
+                    .Item(schema & "sendpassword") = My.Settings.Pochta_Parol
                     .Item(schema & "smtpusessl") = True
                     .Item(schema & "smtpconnectiontimeout") = 60
                     .Update()

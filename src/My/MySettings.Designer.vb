@@ -47,6 +47,23 @@ Namespace My
                 Return defaultInstance
             End Get
         End Property
+        
+        'Учетная запись почты (smtp) для писем автору: только в App.config, не в программе
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property Pochta_Polzovatel() As String
+            Get
+                Return CType(Me("Pochta_Polzovatel"),String)
+            End Get
+        End Property
+        
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property Pochta_Parol() As String
+            Get
+                Return CType(Me("Pochta_Parol"),String)
+            End Get
+        End Property
     End Class
 End Namespace
 

@@ -114,6 +114,13 @@ Public Class SpravkaTest
             Assert.Contains("Subject: Вопрос по расчету 006", Tekst)
             Assert.Contains("polzovatel@mail.example", Tekst)
             Assert.Contains("Проверьте, пожалуйста, расчет балки Б1.", Tekst)
+            ' Пароль почты, с которым идет письмо, - в ProjectSteel.exe.config, а в самой программе его нет.
+            Dim Nastroyki As New Xml.XmlDocument()
+            Nastroyki.Load(Path.Combine(Bin, "ProjectSteel.exe.config"))
+            Dim Parol As String = Nastroyki.SelectSingleNode("//setting[@name='Pochta_Parol']/value").InnerText
+            Assert.NotEmpty(Parol)
+            Assert.DoesNotContain(BitConverter.ToString(Text.Encoding.Unicode.GetBytes(Parol)),
+                                  BitConverter.ToString(File.ReadAllBytes(Path.Combine(Bin, "ProjectSteel.exe"))))
         Finally
             Environment.SetEnvironmentVariable("CDO_PAPKA", Nothing)
             Formy.frmMail = Nothing   ' закрыть насовсем: иначе Mono при выгрузке тестов падает в его финализаторе (Owner)
